@@ -1,0 +1,8 @@
+Public Class About
+    ''' <summary>
+    ''' OK just closes the dialog; it holds no state to save.
+    ''' </summary>
+    Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
+        Me.Close()
+    End Sub
+End Class

@@ -1,0 +1,25 @@
+Module FindCommon
+    Public Property npu As NPUWindow
+    Public Function CountWholeWordFindMeAppearances(FindMeText, FindOptions, CaseSensitive)
+        If Not npu.TextFileHolder.Find(CType(FindMeText, String), 0, npu.TextFileHolder.TextLength, CType(FindOptions, RichTextBoxFinds)) = -1 Then
+            Dim FindMeCount As Integer = 0
+            Dim Delimiters() = {" ", ",", "?", "!", ".", "…", ControlChars.NewLine}
+            ' The added space lets a term at the very end be followed by a delimiter.
+            Dim FindMeInText As String = npu.TextFileHolder.Text & " "
+            Dim FindMeToFindIn As String = CType(FindMeText, String)
+            If Not CaseSensitive Then
+                FindMeInText = FindMeInText.ToLower
+                FindMeToFindIn = FindMeToFindIn.ToLower
+            End If
+            For i As Integer = 0 To FindMeInText.Length - FindMeText.Length - 1
+                For j = 0 To Delimiters.Length - 1
+                    ' A hit needs a delimiter right after the term; the character before it is not
+                    ' checked.
+                    If FindMeInText.Substring(i, FindMeToFindIn.Length + 1) = FindMeToFindIn & Delimiters(j) Then FindMeCount = FindMeCount + 1
+                Next
+            Next
+            Return FindMeCount - 1
+        Else : Return 0
+        End If
+    End Function
+End Module
