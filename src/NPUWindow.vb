@@ -99,8 +99,10 @@ Public Class NPUWindow
             SidebarToolStripMenuItem_Click(sender, e)
             reloadCurrentTheme()
             cleanOutTextFileHolder()
-            Splash_Screen.Hide()
+            ' Under Mono, ShowInTaskbar recreates the window: done after Hide, a message for it
+            ' arrives after SplashKillTimer has closed the splash, and the exception ends the program.
             Splash_Screen.ShowInTaskbar = False
+            Splash_Screen.Hide()
             Splash_Screen.TopMost = False
             Me.Activate()
             SplashKillTimer.Start()
@@ -117,8 +119,8 @@ Public Class NPUWindow
                         Exit For
                     End If
                 Next
-                Open_Passed_File.Hide()
                 Open_Passed_File.ShowInTaskbar = False
+                Open_Passed_File.Hide()
                 OPFKillTimer.Start()
             End If
         End Try
@@ -196,14 +198,14 @@ Public Class NPUWindow
             Exit Sub
         End If
         If MsgBox("Are you sure you want to delete " & currentFile & "?", vbYesNo) = vbYes Then
-            Dim delMethod = FileIO.RecycleOption.SendToRecycleBin
+            Dim delMethod = FileIO.RecycleOption.DeletePermanently
             If My.Settings.UseRecycleBin = True Then
-                delMethod = FileIO.RecycleOption.DeletePermanently
+                delMethod = FileIO.RecycleOption.SendToRecycleBin
             End If
             ' While the form is disabled the Throbber shows. The deletion also raises the
             ' watcher's Deleted event, which refreshes the list.
             Me.Enabled = False
-            My.Computer.FileSystem.DeleteFile(basedir & currentFile, FileIO.UIOption.OnlyErrorDialogs, delMethod)
+            FileIO.FileSystem.DeleteFile(basedir & currentFile, FileIO.UIOption.OnlyErrorDialogs, delMethod)
             cleanOutTextFileHolder()
             Me.Enabled = True
         End If
@@ -236,7 +238,7 @@ Public Class NPUWindow
                 encType = System.Text.Encoding.UTF8
             End If
             My.Computer.FileSystem.WriteAllText(basedir & currentFile, TextFileHolder.Text, False, encType)
-            Dim fullCommand = """" + npuLocation + "\dependencies\unix2dos.exe"""
+            Dim fullCommand = npuLocation + "/dependencies/unix2dos.exe"
             Dim args = """" + basedir + currentFile + """"
             Dim info As New ProcessStartInfo(fullCommand, args)
             info.WindowStyle = ProcessWindowStyle.Hidden
@@ -495,7 +497,7 @@ Public Class NPUWindow
         Dim typeProcess As New Process
         typeProcess.StartInfo.UseShellExecute = False
         typeProcess.StartInfo.RedirectStandardOutput = True
-        typeProcess.StartInfo.FileName = "dependencies\file\bin\file.exe"
+        typeProcess.StartInfo.FileName = "dependencies/file/bin/file.exe"
         typeProcess.StartInfo.CreateNoWindow = True
         typeProcess.StartInfo.Arguments = "-b """ + basedir + currentFile + """"
         typeProcess.Start()
@@ -505,7 +507,7 @@ Public Class NPUWindow
         Dim process2 As New Process
         process2.StartInfo.UseShellExecute = False
         process2.StartInfo.RedirectStandardOutput = True
-        process2.StartInfo.FileName = "dependencies\file\bin\file.exe"
+        process2.StartInfo.FileName = "dependencies/file/bin/file.exe"
         process2.StartInfo.CreateNoWindow = True
         process2.StartInfo.Arguments = "-b --mime-encoding """ + basedir + currentFile + """"
         process2.Start()
@@ -799,13 +801,13 @@ Public Class NPUWindow
     End Sub
 
     Private Sub DeleteToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles DeleteToolStripMenuItem.Click
-        Dim delMethod = FileIO.RecycleOption.SendToRecycleBin
+        Dim delMethod = FileIO.RecycleOption.DeletePermanently
         If My.Settings.UseRecycleBin = True Then
-            delMethod = FileIO.RecycleOption.DeletePermanently
+            delMethod = FileIO.RecycleOption.SendToRecycleBin
         End If
         Dim result = MsgBox("Delete """ & rightClickedFile & """?", vbYesNo)
         If result = vbYes Then
-            My.Computer.FileSystem.DeleteFile(basedir & rightClickedFile, FileIO.UIOption.OnlyErrorDialogs, delMethod)
+            FileIO.FileSystem.DeleteFile(basedir & rightClickedFile, FileIO.UIOption.OnlyErrorDialogs, delMethod)
         End If
     End Sub
 
@@ -895,7 +897,7 @@ Public Class NPUWindow
     End Sub
 
     Private Sub PageSetup_Click(sender As Object, e As EventArgs) Handles PageSetup.Click
-
+        PageSetupDialog1.ShowDialog()
     End Sub
 
     ''' <summary>
@@ -950,7 +952,7 @@ Public Class NPUWindow
                 Dim encodingProcess As New Process
                 encodingProcess.StartInfo.UseShellExecute = False
                 encodingProcess.StartInfo.RedirectStandardOutput = True
-                encodingProcess.StartInfo.FileName = "dependencies\file\bin\file.exe"
+                encodingProcess.StartInfo.FileName = "dependencies/file/bin/file.exe"
                 encodingProcess.StartInfo.CreateNoWindow = True
                 ' -b leaves out the file name, so the output is only the encoding label, such as
                 ' "utf-8", "us-ascii" or "iso-8859-1".
@@ -972,7 +974,7 @@ Public Class NPUWindow
                     Case encodingOutput.Contains("unicode") Or encodingOutput.Contains("utf-16")
                         encType = Encoding.Unicode
                     Case encodingOutput.Contains("ansi") Or encodingOutput.Contains("iso-8859")
-                        encType = Encoding.Default
+                        encType = Encoding.GetEncoding("iso-8859-1")
                     Case encodingOutput.Contains("ascii")
                         encType = Encoding.ASCII
                     ' These outputs mean the file could not be read. UTF-8 is only a placeholder

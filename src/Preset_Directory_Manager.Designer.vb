@@ -27,6 +27,7 @@ Partial Class Preset_Directory_Manager
         Me.Button2 = New System.Windows.Forms.Button()
         Me.Button1 = New System.Windows.Forms.Button()
         Me.ExtBox = New System.Windows.Forms.ListBox()
+        Me.FolderPicker = New System.Windows.Forms.FolderBrowserDialog()
         Me.SuspendLayout()
         '
         'Button6
@@ -97,4 +98,5 @@ Partial Class Preset_Directory_Manager
     Friend WithEvents Button2 As Button
     Friend WithEvents Button1 As Button
     Friend WithEvents ExtBox As ListBox
+    Friend WithEvents FolderPicker As FolderBrowserDialog
 End Class

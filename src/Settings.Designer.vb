@@ -332,7 +332,6 @@ Partial Class Settings
         '
         'Button7
         '
-        Me.Button7.Enabled = False
         Me.Button7.Location = New System.Drawing.Point(318, 296)
         Me.Button7.Margin = New System.Windows.Forms.Padding(3, 2, 3, 2)
         Me.Button7.Name = "Button7"

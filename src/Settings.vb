@@ -58,11 +58,15 @@ Public Class Settings
         Customise_Colours.Show()
     End Sub
 
-    Private Sub Button6_Click(sender As Object, e As EventArgs) Handles Button6.Click, Button7.Click
+    Private Sub Button6_Click(sender As Object, e As EventArgs) Handles Button6.Click
         ' vbDefaultButton2 makes No the default, so pressing Enter declines.
         If MsgBox("Editing the supported file extensions may lead to critical errors and a less stable Notepad Ultra. It is only recommended if you know what you're doing. Continue?", vbCritical + vbQuestion + vbYesNo + vbDefaultButton2, "Be careful!") = vbYes Then
             Supported_File_Extensions.Show()
         End If
+    End Sub
+
+    Private Sub Button7_Click(sender As Object, e As EventArgs) Handles Button7.Click
+        Preset_Directory_Manager.Show()
     End Sub
 
     Private Sub Button5_Click(sender As Object, e As EventArgs) Handles Button5.Click

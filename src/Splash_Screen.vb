@@ -77,6 +77,6 @@ Public Class Splash_Screen
     End Sub
 
     Private Sub CloseButton_Click(sender As Object, e As EventArgs) Handles CloseButton.Click
-
+        End
     End Sub
 End Class

@@ -718,6 +718,18 @@ Namespace My
                 Me("PresetDirectories") = value
             End Set
         End Property
+        
+        <Global.System.Configuration.UserScopedSettingAttribute(),  _
+         Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.Configuration.DefaultSettingValueAttribute("0")>  _
+        Public Property DefaultFileAction() As Integer
+            Get
+                Return CType(Me("DefaultFileAction"),Integer)
+            End Get
+            Set
+                Me("DefaultFileAction") = value
+            End Set
+        End Property
     End Class
 End Namespace
 
