@@ -17,21 +17,22 @@ Public Class NPUWindow
     Dim rightClickedFile As String = ""
     ''' <summary>
     ''' The setter also points BaseDirWatch at the new folder, so the watcher follows every basedir
-    ''' change.
+    ''' change. A "/" (folder pickers give them under Mono) becomes "\", the separator that the path
+    ''' code splits on; the watcher is given the full path, which Mono's watcher needs in its own form.
     ''' </summary>
     Public Property basedir As String
         Get
             Return basedirectory
         End Get
         Private Set(ByVal value As String)
-            basedirectory = value
-            BaseDirWatch.Path = value
+            basedirectory = value.Replace("/", "\")
+            BaseDirWatch.Path = IO.Path.GetFullPath(value)
         End Set
     End Property
 
     ''' <summary>
-    ''' Delete and File Info need a file on disk, so they are off while there is no saved file.
-    ''' Duplicate is the reverse.
+    ''' Delete, File Info and Duplicate need a file on disk, so they are off while there is no saved
+    ''' file.
     ''' </summary>
     Public Property NewFile As Boolean
         Get
@@ -41,7 +42,7 @@ Public Class NPUWindow
             newfilebg = logicValue
 
             FileInfoToolStripMenuItem.Enabled = (Not logicValue)
-            DuplicateToolStripMenuItem.Enabled = logicValue
+            DuplicateToolStripMenuItem.Enabled = (Not logicValue)
             DeleteToolStripMenuItem2.Enabled = (Not logicValue)
         End Set
     End Property
@@ -89,7 +90,7 @@ Public Class NPUWindow
         Catch ex As Exception
             MsgBox("Whoops!" + vbNewLine + "We've run into a bit of a fuckup." + vbNewLine + ex.Message + vbNewLine + "Press F to pay respects, then click OK.", vbOKOnly, "You've gone and busted, my good man")
         Finally
-            BaseDirWatch.Path = basedir
+            BaseDirWatch.Path = IO.Path.GetFullPath(basedir)
             TextFileHolder.Font = My.Settings.Font
             TextFileHolder.WordWrap = My.Settings.WordWrap
             WordWrapToolStripMenuItem.Checked = My.Settings.WordWrap
@@ -462,11 +463,11 @@ Public Class NPUWindow
     End Sub
 
     ''' <summary>
-    ''' A length of 3 is a drive root such as "C:\". The regex matches a share root of the form
-    ''' "\\server\share\". In both cases there is no parent to go to.
+    ''' A length of 3 is a drive root such as "C:\", and "\" is a root too. The regex matches a share
+    ''' root of the form "\\server\share\". In these cases there is no parent to go to.
     ''' </summary>
     Private Sub GoUpToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles GoUpToolStripMenuItem.Click
-        If basedir.Length <> 3 And Regex.IsMatch(basedir, "^\\\\[^?:+\\<>]+\\[^?:\\<>*""|/]+\\$") = False Then
+        If basedir.Length <> 3 And basedir <> "\" And Regex.IsMatch(basedir, "^\\\\[^?:+\\<>]+\\[^?:\\<>*""|/]+\\$") = False Then
             ' This removes the last folder by working on the reversed string, so "first
             ' occurrence" means the last one. Example: "C:\Docs\Notes\" splits to [..., "Notes",
             ' ""], so the segment is "Notes". The reversed text "\setoN\scoD\:C" loses "setoN",
@@ -941,7 +942,7 @@ Public Class NPUWindow
                 GoUpToolStripMenuItem.PerformClick()
             ElseIf My.Computer.FileSystem.DirectoryExists(basedir + FilePicker.SelectedItem.ToString.Substring(1)) Then
                 basedir = basedir + FilePicker.SelectedItem.ToString.Substring(1)
-                BaseDirWatch.Path = basedir
+                BaseDirWatch.Path = IO.Path.GetFullPath(basedir)
                 cleanOutTextFileHolder()
                 Notify("Directory changed", 3)
                 Me.Enabled = True
@@ -999,8 +1000,8 @@ Public Class NPUWindow
                     TextFileHolder.Text = Await reader.ReadToEndAsync()
                     LoadTimeWarningTimer.Stop()
                     Text = "Notepad Ultra: " + currentFile
-                    ' The string converts to Boolean False. This re-enables File Info and Delete
-                    ' and disables Duplicate through the NewFile setter.
+                    ' The string converts to Boolean False. This re-enables File Info, Delete and
+                    ' Duplicate through the NewFile setter.
                     NewFile = "False"
                     reader.Close()
                     ' Assigning a different font first makes the next line a real change, so the

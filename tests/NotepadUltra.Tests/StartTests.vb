@@ -19,8 +19,7 @@ Public Class StartTests
     Public Sub SidebarListsSupportedFilesThenUpThenSubfolders()
         NewDocs("b.ini", "a.txt", "c.md", "d.bat", "e.cfg")
         Directory.CreateDirectory(Path.Combine(Docs, "sub"))
-        Window.Show()
-        Pump(100)
+        ShowWindow()
         Assert.That(Entries(), [Is].EqualTo({" ..\", " sub\", "a.txt", "b.ini", "d.bat", "e.cfg"}))
     End Sub
 

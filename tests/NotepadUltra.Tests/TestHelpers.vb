@@ -30,10 +30,19 @@ Public Module TestHelpers
 
     Public Function OpenWindow(ParamArray files As String()) As NPUWindow
         NewDocs(files)
-        Window.Show()
-        Pump(100)
+        ShowWindow()
         Return Window
     End Function
+
+    ''' <summary>
+    ''' Shows the main window. The program looks for its helpers in its own folder, which in the
+    ''' test run is the test output folder rather than the test host's.
+    ''' </summary>
+    Public Sub ShowWindow()
+        GetType(NPUWindow).GetField("npuLocation", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).SetValue(Window, AppDomain.CurrentDomain.BaseDirectory)
+        Window.Show()
+        Pump(100)
+    End Sub
 
     ''' <summary>
     ''' Closes every form of the program without the save prompt, so the next test starts anew.
@@ -64,24 +73,33 @@ Public Module TestHelpers
     End Function
 
     ''' <summary>
-    ''' Answers the next dialog (a message box or an input box) that opens: types the text, if any,
-    ''' into its text box and clicks the button with the given caption. Returns the dialog's text.
+    ''' Answers the next dialogs (message boxes, input boxes, file dialogs) as they open, one step
+    ''' each: "Yes" clicks that button, "OK|name" first types name into the dialog's text box.
+    ''' Returns the texts the dialogs showed, in order.
     ''' </summary>
-    Public Function Answer(button As String, Optional typed As String = Nothing) As Func(Of String)
-        Dim seen As String = Nothing
-        Dim known = Application.OpenForms.Cast(Of Form).ToList()
+    Public Function Answer(ParamArray steps As String()) As List(Of String)
+        Dim seen As New List(Of String)
+        Dim answered = Application.OpenForms.Cast(Of Form).ToList()
         Dim timer As New Windows.Forms.Timer With {.Interval = 50}
         AddHandler timer.Tick,
             Sub()
-                Dim dialog = Application.OpenForms.Cast(Of Form).FirstOrDefault(Function(f) Not known.Contains(f) AndAlso f.Visible AndAlso AllControls(f).OfType(Of Button).Any(Function(b) b.Text.Replace("&", "") = button))
+                Dim parts = steps(seen.Count).Split("|"c)
+                Dim dialog = Application.OpenForms.Cast(Of Form).FirstOrDefault(Function(f) Not answered.Contains(f) AndAlso f.Visible AndAlso Buttons(f, parts(0)).Any())
                 If dialog Is Nothing Then Exit Sub
-                timer.Stop()
-                seen = String.Join(" ", AllControls(dialog).Select(Function(c) c.Text)) & " " & dialog.Text
-                If typed IsNot Nothing Then AllControls(dialog).OfType(Of TextBox).First().Text = typed
-                AllControls(dialog).OfType(Of Button).First(Function(b) b.Text.Replace("&", "") = button).PerformClick()
+                answered.Add(dialog)
+                ' A message box draws its text itself rather than in a control.
+                Dim message = dialog.GetType().GetField("msgbox_text", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)
+                seen.Add(If(message?.GetValue(dialog), String.Join(" ", AllControls(dialog).Select(Function(c) c.Text))))
+                If seen.Count = steps.Length Then timer.Stop()
+                If parts.Length > 1 Then AllControls(dialog).First(Function(c) TypeOf c Is TextBox Or TypeOf c Is ComboBox).Text = parts(1)
+                Buttons(dialog, parts(0)).First().PerformClick()
             End Sub
         timer.Start()
-        Return Function() seen
+        Return seen
+    End Function
+
+    Private Function Buttons(dialog As Form, caption As String) As IEnumerable(Of Button)
+        Return AllControls(dialog).OfType(Of Button).Where(Function(b) b.Visible And b.Text.Replace("&", "") = caption)
     End Function
 
     Private Function AllControls(parent As Control) As IEnumerable(Of Control)

@@ -1,0 +1,108 @@
+Imports System.Text
+
+Public Class FileTests
+    <TearDown>
+    Public Sub CloseForms()
+        CloseAll()
+    End Sub
+
+    Private Function DocPath(name As String) As String
+        Return Path.Combine(Docs, name)
+    End Function
+
+    <Test>
+    Public Sub SelectingFilesLoadsThemInTheirDetectedEncodings()
+        OpenWindow()
+        File.WriteAllBytes(DocPath("utf8.txt"), Encoding.UTF8.GetBytes("café" & vbLf))
+        File.WriteAllBytes(DocPath("latin1.txt"), Encoding.GetEncoding("iso-8859-1").GetBytes("café" & vbLf))
+        Window.RefreshFileList.PerformClick()
+        For Each name In {"utf8.txt", "latin1.txt"}
+            SelectEntry(name)
+            Assert.That(Window.TextFileHolder.Text, [Is].EqualTo("café" & vbLf), name)
+            Assert.That(Window.Text, [Is].EqualTo("Notepad Ultra: " & name))
+            Assert.That(Window.StatStatus.Text, [Is].EqualTo("Loaded"))
+        Next
+    End Sub
+
+    <Test>
+    Public Sub SaveKeepsTheEncodingWritesCrlfAndClearsUnsaved()
+        OpenWindow()
+        File.WriteAllBytes(DocPath("latin1.txt"), Encoding.GetEncoding("iso-8859-1").GetBytes("café" & vbLf))
+        Window.RefreshFileList.PerformClick()
+        SelectEntry("latin1.txt")
+        Window.TextFileHolder.AppendText("thé" & vbLf)
+        Window.unsavedCheck()
+        Assert.That(Window.Text, [Is].EqualTo("Notepad Ultra: latin1.txt (Unsaved)"))
+        Window.SaveToolStripMenuItem.PerformClick()
+        Assert.That(Window.Text, [Is].EqualTo("Notepad Ultra: latin1.txt"))
+        Assert.That(File.ReadAllBytes(DocPath("latin1.txt")), [Is].EqualTo(Encoding.GetEncoding("iso-8859-1").GetBytes("café" & vbCrLf & "thé" & vbCrLf)))
+    End Sub
+
+    <Test>
+    Public Sub SwitchingAwayFromAnEditedFileAsksToSaveIt()
+        OpenWindow("a.txt", "b.txt")
+        SelectEntry("a.txt")
+        Window.TextFileHolder.Text = "edited"
+        Window.unsavedCheck()
+        Dim prompt = Answer("Yes")
+        SelectEntry("b.txt")
+        Assert.That(prompt.Single, Does.Contain("Save changes made to ""a.txt""?"))
+        Assert.That(File.ReadAllText(DocPath("a.txt")), [Is].EqualTo("edited"))
+        Assert.That(Window.TextFileHolder.Text, [Is].EqualTo("text of b.txt" & vbLf))
+    End Sub
+
+    <Test>
+    Public Sub NewThenSaveAsWritesTheTextToTheChosenFile()
+        OpenWindow("a.txt")
+        Window.NewToolStripMenuItem.PerformClick()
+        Window.TextFileHolder.Text = "fresh"
+        Window.SaveDialogue.FileName = DocPath("fresh.txt")
+        Answer("Save")
+        Window.SaveToolStripMenuItem.PerformClick()
+        Assert.That(File.ReadAllText(DocPath("fresh.txt")), [Is].EqualTo("fresh"))
+    End Sub
+
+    <Test>
+    Public Sub DeletingTheCurrentFileNeedsYes()
+        OpenWindow("a.txt", "b.txt")
+        SelectEntry("a.txt")
+        Answer("No")
+        Window.DeleteToolStripMenuItem2.PerformClick()
+        Assert.That(File.Exists(DocPath("a.txt")))
+        Answer("Yes")
+        Window.DeleteToolStripMenuItem2.PerformClick()
+        Assert.That(File.Exists(DocPath("a.txt")), [Is].False)
+        Assert.That(WaitFor(Function() Not Entries().Contains("a.txt")), "the list was not refreshed")
+    End Sub
+
+    <Test>
+    Public Sub DeletingFromTheSidebarMenuRemovesTheRightClickedFile()
+        OpenWindow("a.txt", "b.txt")
+        Dim item = Window.FilePicker.GetItemRectangle(Entries().ToList.IndexOf("b.txt"))
+        Window.GetFileToShowMenuFor(Window.FilePicker, New MouseEventArgs(MouseButtons.Right, 1, item.X + 2, item.Y + 2, 0))
+        Answer("Yes")
+        Window.DeleteToolStripMenuItem.PerformClick()
+        Assert.That(File.Exists(DocPath("b.txt")), [Is].False)
+        Assert.That(File.Exists(DocPath("a.txt")))
+        Assert.That(WaitFor(Function() Not Entries().Contains("b.txt")), "the list was not refreshed")
+    End Sub
+
+    <Test>
+    Public Sub DuplicateAddsTxtToAnUnsupportedNameAndAsksAgainOnAClash()
+        OpenWindow("a.txt", "b.txt")
+        SelectEntry("a.txt")
+        Dim shown = Answer("OK|b.txt", "OK", "OK|copy.md")
+        Window.DuplicateToolStripMenuItem.PerformClick()
+        Assert.That(shown(1), Does.Contain("""b.txt"" already exists"))
+        Assert.That(File.ReadAllText(DocPath("copy.md.txt")), [Is].EqualTo("text of a.txt" & vbLf))
+    End Sub
+
+    <Test>
+    Public Sub FileInfoShowsTypeEncodingSizeAndCreationDate()
+        OpenWindow("a.txt")
+        SelectEntry("a.txt")
+        Dim info = Answer("OK")
+        Window.FileInfoToolStripMenuItem.PerformClick()
+        Assert.That(info.Single, Does.Contain("Detected type: ASCII text").And.Contain("Detected encoding: us-ascii").And.Contain("14 Bytes").And.Contain("Creation date: "))
+    End Sub
+End Class
