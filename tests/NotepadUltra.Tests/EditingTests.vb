@@ -1,0 +1,112 @@
+Public Class EditingTests
+    Const Sample = "Cat sat, cat! bobcat" & vbLf & "cat cats"
+
+    <TearDown>
+    Public Sub CloseForms()
+        CloseAll()
+    End Sub
+
+    Private Function OpenFind() As Find
+        OpenWindow()
+        Window.TextFileHolder.Text = Sample
+        Window.FindToolStripMenuItem.PerformClick()
+        Return MyProject.Forms.Find
+    End Function
+
+    Private Function OpenReplace(replaceWith As String) As FindReplace
+        OpenWindow()
+        Window.TextFileHolder.Text = Sample
+        Window.ReplaceToolStripMenuItem.PerformClick()
+        Dim replace = MyProject.Forms.FindReplace
+        replace.FindMe.Text = "cat"
+        replace.ReplaceWithMe.Text = replaceWith
+        Return replace
+    End Function
+
+    <Test>
+    Public Sub FindCountsFollowMatchCaseAndWholeWord()
+        Dim find = OpenFind()
+        find.FindMe.Text = "cat"
+        ' Whole Word needs a delimiter after the term only: "bobcat" before a line end counts, "cats" not.
+        For Each setting In {(False, False, 5), (True, False, 4), (False, True, 4), (True, True, 3)}
+            find.MatchCaseCheckbox.Checked = setting.Item1
+            find.WholeWordCheckbox.Checked = setting.Item2
+            find.NextButton.PerformClick()
+            Assert.That(find.CountFindMeAppearances(), [Is].EqualTo(setting.Item3), setting.ToString)
+        Next
+        find.Close()
+        Window.FindToolStripMenuItem.PerformClick()
+        find = MyProject.Forms.Find
+        find.FindMe.Text = "sat"
+        find.NextButton.PerformClick()
+        Assert.That(find.FindStatus.Text, [Is].EqualTo("Found 1 result"))
+    End Sub
+
+    <Test>
+    Public Sub WholeWordNeedsAWordEndAfterTheTerm()
+        Dim find = OpenFind()
+        find.WholeWordCheckbox.Checked = True
+        find.FindMe.Text = "ca"
+        find.NextButton.PerformClick()
+        Assert.That(find.FindStatus.Text, [Is].EqualTo("Found 0 results"))
+    End Sub
+
+    <Test>
+    Public Sub FindNextSelectsTheNextMatchAndLoopsAfterTheLast()
+        Dim find = OpenFind()
+        find.FindMe.Text = "sat"
+        find.NextButton.PerformClick()
+        Assert.That(Window.TextFileHolder.SelectionStart, [Is].EqualTo(4))
+        find.NextButton.PerformClick()
+        Assert.That(find.FindStatus.Text, [Is].EqualTo("Reached last instance, looping"))
+        Assert.That(Window.TextFileHolder.SelectionStart, [Is].EqualTo(4))
+    End Sub
+
+    <Test>
+    Public Sub ShowAllCountsEveryMatch()
+        Dim find = OpenFind()
+        find.FindMe.Text = "cat"
+        find.HighlightAllButton.PerformClick()
+        Assert.That(find.FindStatus.Text, [Is].EqualTo("Found 5 results"))
+    End Sub
+
+    <Test>
+    Public Sub ReplaceOnceReplacesTheNextMatch()
+        Dim replace = OpenReplace("dog")
+        replace.ReplaceOnceButton.PerformClick()
+        Assert.That(Window.TextFileHolder.Text, [Is].EqualTo("Cat sat, dog! bobcat" & vbLf & "cat cats"))
+    End Sub
+
+    <Test>
+    Public Sub ReplaceAllReplacesEveryMatch()
+        Dim replace = OpenReplace("dog")
+        replace.MatchCaseCheckBox.Checked = True
+        replace.ReplaceAllButton.PerformClick()
+        Assert.That(Window.TextFileHolder.Text, [Is].EqualTo("Cat sat, dog! bobdog" & vbLf & "dog dogs"))
+    End Sub
+
+    <Test>
+    Public Sub ViewNextBackwardsFindsTheEarlierMatch()
+        Dim replace = OpenReplace("")
+        replace.ViewNextButton.PerformClick()
+        replace.ViewNextButton.PerformClick()
+        replace.BackwardsRadio.Checked = True
+        replace.ViewNextButton.PerformClick()
+        Assert.That(Window.TextFileHolder.SelectionStart, [Is].EqualTo(9))
+    End Sub
+
+    <Test>
+    Public Sub HighlightAllReportsTheCount()
+        Dim replace = OpenReplace("")
+        replace.HighlightAllButton.PerformClick()
+        Assert.That(replace.FindStatus.Text, [Is].EqualTo("Found 5 results"))
+    End Sub
+
+    <Test>
+    Public Sub InsertTimeDateTypesTheClock()
+        OpenWindow()
+        Window.TextFileHolder.Text = ""
+        Window.TimeDateToolStripMenuItem1.PerformClick()
+        Assert.That(Window.TextFileHolder.Text, Does.EndWith(Date.Now.ToShortDateString))
+    End Sub
+End Class
