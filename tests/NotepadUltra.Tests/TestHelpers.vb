@@ -26,6 +26,7 @@ Public Module TestHelpers
         Next
         MySettings.Default.Reset()
         MySettings.Default.WorkingDirectory = Docs
+        FileToOpen = Nothing
     End Sub
 
     Public Function OpenWindow(ParamArray files As String()) As NPUWindow
