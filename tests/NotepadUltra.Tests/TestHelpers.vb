@@ -24,7 +24,12 @@ Public Module TestHelpers
         For Each name In files
             File.WriteAllText(Path.Combine(Docs, name), "text of " & name & vbLf)
         Next
-        MySettings.Default.Reset()
+        ' The test run's own settings file goes, so every setting is back at its default.
+        Dim appData = Environment.GetFolderPath(Environment.SpecialFolder.LocalApplicationData)
+        For Each folder In Directory.GetDirectories(appData).SelectMany(Function(d) Directory.GetDirectories(d, "*NotepadUltra.Tests*"))
+            Directory.Delete(folder, True)
+        Next
+        MySettings.Default.Reload()
         MySettings.Default.WorkingDirectory = Docs
         FileToOpen = Nothing
     End Sub
