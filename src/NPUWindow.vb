@@ -783,7 +783,7 @@ Public Class NPUWindow
     End Sub
 
     Private Sub ShowInExplorer_Click(sender As Object, e As EventArgs) Handles ShowInExplorer.Click
-        Process.Start("explorer.exe", "/select, " & basedir & rightClickedFile)
+        Process.Start("explorer.exe", "/select, """ & basedir & rightClickedFile & """")
     End Sub
 
     ''' <summary>
