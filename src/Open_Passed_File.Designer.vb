@@ -87,7 +87,6 @@ Partial Class Open_Passed_File
         Me.MaximizeBox = False
         Me.MinimizeBox = False
         Me.CancelButton = Me.CancelOpenButton
-        Me.StartPosition = System.Windows.Forms.FormStartPosition.CenterScreen
         Me.Name = "Open_Passed_File"
         Me.Text = "Open File"
         Me.ResumeLayout(False)

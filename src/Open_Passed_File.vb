@@ -7,6 +7,13 @@ Public Class Open_Passed_File
 
     Private Sub Open_Passed_File_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         FileNameLabel.Text = "Open """ & GetFile(FileToOpen) & """ by:"
+    End Sub
+
+    ''' <summary>
+    ''' The main window's Load recreates this window (ShowInTaskbar), which under Mono raises Load
+    ''' again, so the stored action runs once the window is shown.
+    ''' </summary>
+    Private Sub Open_Passed_File_Shown(sender As Object, e As EventArgs) Handles MyBase.Shown
         If My.Settings.DefaultFileAction <> 0 Then
             OpenPassedFile(My.Settings.DefaultFileAction)
         End If

@@ -41,8 +41,9 @@ Public Class Splash_Screen
             Open_Passed_File.Show()
             ' Stop the timer so the hidden splash never becomes visible.
             ShowSplashTimer.Stop()
-            Me.Hide()
+            ' As in NPUWindow's Load: ShowInTaskbar recreates the window under Mono, so it goes first.
             ShowInTaskbar = False
+            Me.Hide()
             Exit Sub
         End If
 
