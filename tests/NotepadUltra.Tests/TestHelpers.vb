@@ -80,7 +80,8 @@ Public Module TestHelpers
 
     ''' <summary>
     ''' Answers the next dialogs (message boxes, input boxes, file dialogs) as they open, one step
-    ''' each: "Yes" clicks that button, "OK|name" first types name into the dialog's text box.
+    ''' each: "Yes" clicks that button, "OK|name" first types name into the dialog's text box, "Close"
+    ''' closes the dialog (a print preview has no buttons of its own).
     ''' Returns the texts the dialogs showed, in order.
     ''' </summary>
     Public Function Answer(ParamArray steps As String()) As List(Of String)
@@ -90,7 +91,7 @@ Public Module TestHelpers
         AddHandler timer.Tick,
             Sub()
                 Dim parts = steps(seen.Count).Split("|"c)
-                Dim dialog = Application.OpenForms.Cast(Of Form).FirstOrDefault(Function(f) Not answered.Contains(f) AndAlso f.Visible AndAlso Buttons(f, parts(0)).Any())
+                Dim dialog = Application.OpenForms.Cast(Of Form).FirstOrDefault(Function(f) Not answered.Contains(f) AndAlso f.Visible AndAlso (parts(0) = "Close" Or Buttons(f, parts(0)).Any()))
                 If dialog Is Nothing Then Exit Sub
                 answered.Add(dialog)
                 ' A message box draws its text itself rather than in a control.
@@ -98,7 +99,7 @@ Public Module TestHelpers
                 seen.Add(If(message?.GetValue(dialog), String.Join(" ", AllControls(dialog).Select(Function(c) c.Text))))
                 If seen.Count = steps.Length Then timer.Stop()
                 If parts.Length > 1 Then AllControls(dialog).First(Function(c) TypeOf c Is TextBox Or TypeOf c Is ComboBox).Text = parts(1)
-                Buttons(dialog, parts(0)).First().PerformClick()
+                If parts(0) = "Close" Then dialog.Close() Else Buttons(dialog, parts(0)).First().PerformClick()
             End Sub
         timer.Start()
         Return seen
