@@ -98,6 +98,18 @@ Public Class FileTests
     End Sub
 
     <Test>
+    Public Sub AReadLastingOverTenSecondsShowsTheLoadTimeWarning()
+        OpenWindow()
+        ' A named pipe whose writer holds it open for eleven seconds makes a slow read.
+        Process.Start("mkfifo", DocPath("slow.txt")).WaitForExit()
+        Process.Start("sh", "-c ""exec 3>'" & DocPath("slow.txt") & "'; printf slow >&3; sleep 11""")
+        Window.RefreshFileList.PerformClick()
+        Window.FilePicker.SelectedItem = "slow.txt"
+        Assert.That(WaitFor(Function() MyProject.Forms.LoadTimeWarning.Visible, 15), "no warning")
+        Assert.That(WaitFor(Function() Window.TextFileHolder.Text = "slow", 15), "the read did not finish")
+    End Sub
+
+    <Test>
     Public Sub FileInfoShowsTypeEncodingSizeAndCreationDate()
         OpenWindow("a.txt")
         SelectEntry("a.txt")
