@@ -63,7 +63,7 @@ Partial Class Customise_Colours
         '
         Me.ChangeButton.Location = New System.Drawing.Point(238, 123)
         Me.ChangeButton.Name = "ChangeButton"
-        Me.ChangeButton.Size = New System.Drawing.Size(75, 23)
+        Me.ChangeButton.Size = New System.Drawing.Size(75, 28)
         Me.ChangeButton.TabIndex = 3
         Me.ChangeButton.Text = "Change..."
         Me.ChangeButton.UseVisualStyleBackColor = True
@@ -72,7 +72,7 @@ Partial Class Customise_Colours
         '
         Me.SaveButton.Location = New System.Drawing.Point(238, 260)
         Me.SaveButton.Name = "SaveButton"
-        Me.SaveButton.Size = New System.Drawing.Size(75, 23)
+        Me.SaveButton.Size = New System.Drawing.Size(75, 28)
         Me.SaveButton.TabIndex = 5
         Me.SaveButton.Text = "Save"
         Me.SaveButton.UseVisualStyleBackColor = True
@@ -81,7 +81,7 @@ Partial Class Customise_Colours
         '
         Me.DiscardButton.Location = New System.Drawing.Point(12, 260)
         Me.DiscardButton.Name = "DiscardButton"
-        Me.DiscardButton.Size = New System.Drawing.Size(75, 23)
+        Me.DiscardButton.Size = New System.Drawing.Size(75, 28)
         Me.DiscardButton.TabIndex = 4
         Me.DiscardButton.Text = "Cancel"
         Me.DiscardButton.UseVisualStyleBackColor = True

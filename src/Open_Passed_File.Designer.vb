@@ -41,7 +41,7 @@ Partial Class Open_Passed_File
         '
         Me.SetDirectoryButton.Location = New System.Drawing.Point(12, 52)
         Me.SetDirectoryButton.Name = "SetDirectoryButton"
-        Me.SetDirectoryButton.Size = New System.Drawing.Size(110, 23)
+        Me.SetDirectoryButton.Size = New System.Drawing.Size(110, 28)
         Me.SetDirectoryButton.TabIndex = 1
         Me.SetDirectoryButton.Text = "Set directory"
         Me.SetDirectoryButton.UseVisualStyleBackColor = True
@@ -50,7 +50,7 @@ Partial Class Open_Passed_File
         '
         Me.CopyButton.Location = New System.Drawing.Point(128, 52)
         Me.CopyButton.Name = "CopyButton"
-        Me.CopyButton.Size = New System.Drawing.Size(75, 23)
+        Me.CopyButton.Size = New System.Drawing.Size(75, 28)
         Me.CopyButton.TabIndex = 2
         Me.CopyButton.Text = "Copy"
         Me.CopyButton.UseVisualStyleBackColor = True
@@ -59,7 +59,7 @@ Partial Class Open_Passed_File
         '
         Me.MoveButton.Location = New System.Drawing.Point(209, 52)
         Me.MoveButton.Name = "MoveButton"
-        Me.MoveButton.Size = New System.Drawing.Size(75, 23)
+        Me.MoveButton.Size = New System.Drawing.Size(75, 28)
         Me.MoveButton.TabIndex = 3
         Me.MoveButton.Text = "Move"
         Me.MoveButton.UseVisualStyleBackColor = True
@@ -68,7 +68,7 @@ Partial Class Open_Passed_File
         '
         Me.CancelOpenButton.Location = New System.Drawing.Point(323, 52)
         Me.CancelOpenButton.Name = "CancelOpenButton"
-        Me.CancelOpenButton.Size = New System.Drawing.Size(75, 23)
+        Me.CancelOpenButton.Size = New System.Drawing.Size(75, 28)
         Me.CancelOpenButton.TabIndex = 4
         Me.CancelOpenButton.Text = "Cancel"
         Me.CancelOpenButton.UseVisualStyleBackColor = True

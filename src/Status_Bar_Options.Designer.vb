@@ -107,7 +107,7 @@ Partial Class Status_Bar_Options
         '
         Me.SaveButton.Location = New System.Drawing.Point(147, 198)
         Me.SaveButton.Name = "SaveButton"
-        Me.SaveButton.Size = New System.Drawing.Size(75, 23)
+        Me.SaveButton.Size = New System.Drawing.Size(75, 28)
         Me.SaveButton.TabIndex = 8
         Me.SaveButton.Text = "Save"
         Me.SaveButton.UseVisualStyleBackColor = True
@@ -116,7 +116,7 @@ Partial Class Status_Bar_Options
         '
         Me.DiscardButton.Location = New System.Drawing.Point(12, 198)
         Me.DiscardButton.Name = "DiscardButton"
-        Me.DiscardButton.Size = New System.Drawing.Size(75, 23)
+        Me.DiscardButton.Size = New System.Drawing.Size(75, 28)
         Me.DiscardButton.TabIndex = 7
         Me.DiscardButton.Text = "Cancel"
         Me.DiscardButton.UseVisualStyleBackColor = True

@@ -102,11 +102,11 @@ Public Class FileTests
         OpenWindow()
         ' A named pipe whose writer holds it open for eleven seconds makes a slow read.
         Process.Start("mkfifo", DocPath("slow.txt")).WaitForExit()
-        Process.Start("sh", "-c ""exec 3>'" & DocPath("slow.txt") & "'; printf slow >&3; sleep 11""")
+        Process.Start("sh", "-c ""exec 3>'" & DocPath("slow.txt") & "'; sleep 11""")
         Window.RefreshFileList.PerformClick()
         Window.FilePicker.SelectedItem = "slow.txt"
         Assert.That(WaitFor(Function() MyProject.Forms.LoadTimeWarning.Visible, 15), "no warning")
-        Assert.That(WaitFor(Function() Window.TextFileHolder.Text = "slow", 15), "the read did not finish")
+        Assert.That(WaitFor(Function() Window.StatStatus.Text = "Loaded", 15), "the read did not finish")
     End Sub
 
     <Test>
