@@ -78,8 +78,7 @@ Public Class FileTests
     <Test>
     Public Sub DeletingFromTheSidebarMenuRemovesTheRightClickedFile()
         OpenWindow("a.txt", "b.txt")
-        Dim item = Window.FilePicker.GetItemRectangle(Entries().ToList.IndexOf("b.txt"))
-        Window.GetFileToShowMenuFor(Window.FilePicker, New MouseEventArgs(MouseButtons.Right, 1, item.X + 2, item.Y + 2, 0))
+        RightClick("b.txt")
         Answer("Yes")
         Window.DeleteToolStripMenuItem.PerformClick()
         Assert.That(File.Exists(DocPath("b.txt")), [Is].False)

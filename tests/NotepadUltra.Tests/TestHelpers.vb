@@ -121,6 +121,14 @@ Public Module TestHelpers
         Assert.That(WaitFor(Function() Window.Enabled), "the load did not finish")
     End Sub
 
+    ''' <summary>
+    ''' Presses the right mouse button on a sidebar entry, which picks the file the menu is for.
+    ''' </summary>
+    Public Sub RightClick(entry As String)
+        Dim item = Window.FilePicker.GetItemRectangle(Window.FilePicker.Items.IndexOf(entry))
+        Window.GetFileToShowMenuFor(Window.FilePicker, New MouseEventArgs(MouseButtons.Right, 1, item.X + 2, item.Y + 2, 0))
+    End Sub
+
     Public Function Entries() As String()
         Return Window.FilePicker.Items.Cast(Of Object).Select(Function(i) i.ToString).ToArray
     End Function
