@@ -5,11 +5,10 @@ Public Class Customise_Colours
     Dim edits As New Dictionary(Of String, Color)
 
     ''' <summary>
-    ''' The setting name of the selected colour, such as "NiteTextBG" (the Night theme's settings
-    ''' are named "Nite", as in NPUWindow.ChangeTheme).
+    ''' The setting name of the selected colour, such as "NiteTextBG".
     ''' </summary>
     Private Function SelectedSetting() As String
-        Return {"Standard", "Nite", "Tertiary"}(ThemePicker.SelectedIndex) & ColourList.SelectedItem
+        Return ThemeSettingNames(ThemePicker.SelectedIndex) & ColourList.SelectedItem
     End Function
 
     Private Sub Customise_Colours_Load(sender As Object, e As EventArgs) Handles MyBase.Load

@@ -10,6 +10,12 @@ Public Module Extensions
     ''' </summary>
     Public FileToOpen As String
 
+    ''' <summary>
+    ''' The start of each theme's setting names, by index as in NPUWindow.ChangeTheme: 0 Standard,
+    ''' 1 Night (settings named "Nite"), 2 Tertiary.
+    ''' </summary>
+    Public ReadOnly ThemeSettingNames As String() = {"Standard", "Nite", "Tertiary"}
+
     Public Class Notification
         Public Property Text As String
         Public Property Category As Integer
@@ -45,11 +51,8 @@ Public Module Extensions
         Return Icon.FromHandle(My.Resources.npu_icon_256.GetHicon())
     End Function
 
-    ''' <summary>
-    ''' Index as in NPUWindow.ChangeTheme: 0 Standard, 1 Night (settings named "Nite"), 2 Tertiary.
-    ''' </summary>
     Public Function ReturnThemeSettingsAsThemeObject(index As Integer) As Theme
-        Dim themeName = {"Standard", "Nite", "Tertiary"}(index)
+        Dim themeName = ThemeSettingNames(index)
         Return New Theme With {
             .NotificationCriticalBG = CallByName(My.Settings, themeName & "NotifyColourCritical", CallType.Get),
             .NotificationCriticalFG = CallByName(My.Settings, themeName & "NotifyTextColourCritical", CallType.Get),
