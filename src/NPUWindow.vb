@@ -94,7 +94,7 @@ Public Class NPUWindow
             TextFileHolder.Font = My.Settings.Font
             TextFileHolder.WordWrap = My.Settings.WordWrap
             WordWrapToolStripMenuItem.Checked = My.Settings.WordWrap
-            showSidebar = Not My.Settings.ShowSidebar
+            SidebarToolStripMenuItem.Checked = Not My.Settings.ShowSidebar
             ' The click handler toggles based on the menu item's Checked state, and it sets
             ' showSidebar and the layout itself.
             SidebarToolStripMenuItem_Click(sender, e)
@@ -279,8 +279,9 @@ Public Class NPUWindow
             StatStatus.Text = "Saving..."
         End If
         ' Only the last path segment is kept. For example "C:\x\notes.txt" becomes "notes.txt". If
-        ' the dialog was cancelled, FileName still holds its previous value.
-        currentFile = SaveDialogue.FileName.Split("\")(SaveDialogue.FileName.Split("\").Length - 1)
+        ' the dialog was cancelled, FileName still holds its previous value. Under Mono the dialog
+        ' gives "/" paths once it has been used, so they count as "\" too.
+        currentFile = SaveDialogue.FileName.Replace("/", "\").Split("\")(SaveDialogue.FileName.Replace("/", "\").Split("\").Length - 1)
 
         If Text.EndsWith(" (Unsaved)") Then
             Text = Extensions.RemoveEnding(Text, 10)
@@ -449,7 +450,8 @@ Public Class NPUWindow
 
     Private Sub CustomToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles CustomToolStripMenuItem.Click
         FontPicker.ShowDialog()
-        TextFileHolder.Font = FontPicker.Font
+        ' Mono's FontDialog disposes its own Font when it is used again, so the text box gets a copy.
+        TextFileHolder.Font = New Font(FontPicker.Font, FontPicker.Font.Style)
         My.Settings.Font = TextFileHolder.Font
     End Sub
 
@@ -709,13 +711,6 @@ Public Class NPUWindow
         If duplicateFilename Is "" Or NewFile = True Then
             Exit Sub
         End If
-        If My.Computer.FileSystem.FileExists(basedir + duplicateFilename) Then
-            Dim result As MsgBoxResult = MsgBox("A file with the name """ + duplicateFilename + """ already exists. Please choose a different name.", vbOKCancel)
-            If result = vbOK Then
-                DuplicateToolStripMenuItem.PerformClick()
-            End If
-            Exit Sub
-        End If
         Dim extensionSupported As Boolean = False
         For i = 0 To My.Settings.SupportedExtensions.Count - 1
             If duplicateFilename.EndsWith("." + My.Settings.SupportedExtensions(i)) Then
@@ -729,6 +724,13 @@ Public Class NPUWindow
         ' sidebar.
         If Not extensionSupported Then
             duplicateFilename = duplicateFilename + ".txt"
+        End If
+        If My.Computer.FileSystem.FileExists(basedir + duplicateFilename) Then
+            Dim result As MsgBoxResult = MsgBox("A file with the name """ + duplicateFilename + """ already exists. Please choose a different name.", vbOKCancel)
+            If result = vbOK Then
+                DuplicateToolStripMenuItem.PerformClick()
+            End If
+            Exit Sub
         End If
         Dim originalFilename = currentFile
         currentFile = duplicateFilename
@@ -783,7 +785,8 @@ Public Class NPUWindow
     End Sub
 
     Private Sub ShowInExplorer_Click(sender As Object, e As EventArgs) Handles ShowInExplorer.Click
-        Process.Start("explorer.exe", "/select, """ & basedir & rightClickedFile & """")
+        ' A folder entry such as " sub\" is passed as "sub": a "\" before the closing quote would escape it.
+        Process.Start("explorer.exe", "/select, """ & basedir & rightClickedFile.Trim(" "c, "\"c) & """")
     End Sub
 
     ''' <summary>
@@ -888,6 +891,15 @@ Public Class NPUWindow
     Private Sub OPFKillTimer_Tick(sender As Object, e As EventArgs) Handles OPFKillTimer.Tick
         Open_Passed_File.Close()
         OPFKillTimer.Stop()
+    End Sub
+
+    ''' <summary>
+    ''' The splash and Open_Passed_File wait hidden for the two timers above. Closed first, this window
+    ''' takes the timers with it, and the hidden forms would keep the program running.
+    ''' </summary>
+    Private Sub closeStartupForms(sender As Object, e As EventArgs) Handles Me.FormClosed
+        If SplashKillTimer.Enabled Then SplashKillTimer_Tick(sender, e)
+        If OPFKillTimer.Enabled Then OPFKillTimer_Tick(sender, e)
     End Sub
 
     Private Sub FilePickerMenu_Opening(sender As Object, e As CancelEventArgs) Handles FilePickerMenu.Opening

@@ -21,6 +21,11 @@ Public Class Open_Passed_File
 
     Private Sub OpenPassedFile(action As Integer)
         Dim target = IO.Path.Combine(My.Settings.WorkingDirectory, GetFile(FileToOpen))
+        ' On a clash nothing is copied or moved, and the main window selects the file already there.
+        If action > 1 AndAlso My.Computer.FileSystem.FileExists(target) Then
+            MsgBox("A file with the name """ + GetFile(FileToOpen) + """ already exists in the working directory.")
+            action = 0
+        End If
         Select Case action
             Case 1
                 My.Settings.WorkingDirectory = FileToOpen.Remove(FileToOpen.Length - GetFile(FileToOpen).Length)

@@ -56,10 +56,16 @@ Public Class FileTests
         OpenWindow("a.txt")
         Window.NewToolStripMenuItem.PerformClick()
         Window.TextFileHolder.Text = "fresh"
+        ' Under Mono the dialog gives "/" paths.
         Window.SaveDialogue.FileName = DocPath("fresh.txt")
         Answer("Save")
         Window.SaveToolStripMenuItem.PerformClick()
         Assert.That(File.ReadAllText(DocPath("fresh.txt")), [Is].EqualTo("fresh"))
+        ' The list picks up the new file and opens it, so the next Save writes to it in place.
+        Assert.That(WaitFor(Function() Window.Text = "Notepad Ultra: fresh.txt"))
+        Window.TextFileHolder.Text = "saved again"
+        Window.SaveToolStripMenuItem.PerformClick()
+        Assert.That(File.ReadAllText(DocPath("fresh.txt")), [Is].EqualTo("saved again"))
     End Sub
 
     <Test>
@@ -90,9 +96,11 @@ Public Class FileTests
     Public Sub DuplicateAddsTxtToAnUnsupportedNameAndAsksAgainOnAClash()
         OpenWindow("a.txt", "b.txt")
         SelectEntry("a.txt")
-        Dim shown = Answer("OK|b.txt", "OK", "OK|copy.md")
+        Dim shown = Answer("OK|b.txt", "OK", "OK|b", "OK", "OK|copy.md")
         Window.DuplicateToolStripMenuItem.PerformClick()
         Assert.That(shown(1), Does.Contain("""b.txt"" already exists"))
+        ' "b" clashes once ".txt" is added.
+        Assert.That(shown(3), Does.Contain("""b.txt"" already exists"))
         Assert.That(File.ReadAllText(DocPath("copy.md.txt")), [Is].EqualTo("text of a.txt" & vbLf))
     End Sub
 

@@ -76,7 +76,9 @@ Public Class FolderTests
 
     <Test>
     Public Sub ShowInExplorerHandsTheRightClickedFileToExplorer()
-        OpenWindow("a.txt")
+        NewDocs("a.txt")
+        Directory.CreateDirectory(Path.Combine(Docs, "sub"))
+        ShowWindow()
         ' An explorer.exe of the test's own, first on PATH, writes down what it was given.
         Dim fake = Path.Combine(Docs, "bin")
         Directory.CreateDirectory(fake)
@@ -87,5 +89,9 @@ Public Class FolderTests
         Window.ShowInExplorer.PerformClick()
         Assert.That(WaitFor(Function() File.Exists(Path.Combine(Docs, "shown"))))
         Assert.That(WaitFor(Function() File.ReadAllText(Path.Combine(Docs, "shown")) = "/select, " & Window.basedir & "a.txt"))
+        ' A folder entry is shown by its name, without the list's space and "\".
+        RightClick(" sub\")
+        Window.ShowInExplorer.PerformClick()
+        Assert.That(WaitFor(Function() File.ReadAllText(Path.Combine(Docs, "shown")) = "/select, " & Window.basedir & "sub"))
     End Sub
 End Class

@@ -42,9 +42,12 @@ Public Class LookTests
 
     <Test>
     Public Sub SidebarAndWordWrapToggle()
-        OpenWindow()
-        Window.SidebarToolStripMenuItem.PerformClick()
+        NewDocs()
+        MySettings.Default.ShowSidebar = False
+        ShowWindow()
         Assert.That(Window.FilePicker.Visible, [Is].False)
+        Window.SidebarToolStripMenuItem.PerformClick()
+        Assert.That(Window.FilePicker.Visible)
         Window.WordWrapToolStripMenuItem.PerformClick()
         Assert.That(Window.TextFileHolder.WordWrap, [Is].False)
     End Sub
@@ -69,6 +72,16 @@ Public Class LookTests
         Window.ArialToolStripMenuItem.PerformClick()
         Assert.That(MySettings.Default.Font.OriginalFontName, [Is].EqualTo("Arial"))
         Assert.That(Window.TextFileHolder.Font.SizeInPoints, [Is].EqualTo(12))
+    End Sub
+
+    <Test>
+    Public Sub TheCustomFontIsAppliedAsACopyOfTheDialogsOwn()
+        OpenWindow()
+        Answer("OK")
+        Window.CustomToolStripMenuItem.PerformClick()
+        Assert.That(Window.TextFileHolder.Font, [Is].EqualTo(Window.FontPicker.Font))
+        ' Mono's FontDialog disposes its own Font when it is next used.
+        Assert.That(Window.TextFileHolder.Font, [Is].Not.SameAs(Window.FontPicker.Font))
     End Sub
 
     <Test>

@@ -47,6 +47,31 @@ Public Class PassedFileTests
     End Sub
 
     <Test>
+    Public Sub CopyOrMoveOntoAFileOfThatNameOpensTheOneThere()
+        File.WriteAllText(Path.Combine(Docs, "note.txt"), "already here")
+        MySettings.Default.DefaultFileAction = 3
+        Dim shown = Answer("OK")
+        MyProject.Forms.Open_Passed_File.Show()
+        Assert.That(WaitFor(Function() Window.Visible AndAlso Window.TextFileHolder.Text = "already here"))
+        Assert.That(shown.Single, Does.Contain("""note.txt"" already exists"))
+        Assert.That(File.ReadAllText(Path.Combine(other, "note.txt")), [Is].EqualTo("passed text"))
+    End Sub
+
+    <Test>
+    Public Sub ClosingTheMainWindowFirstClosesTheHiddenStartupForms()
+        MySettings.Default.DefaultFileAction = 2
+        Dim splash = MyProject.Forms.Splash_Screen
+        Dim ask = MyProject.Forms.Open_Passed_File
+        ' The main window is closed before its timers would close the splash and the ask window.
+        Window.SplashKillTimer.Interval = 60000
+        Window.OPFKillTimer.Interval = 60000
+        splash.Show()
+        Assert.That(WaitFor(Function() Window.Visible AndAlso Window.Enabled))
+        Window.Close()
+        Assert.That(splash.IsDisposed And ask.IsDisposed)
+    End Sub
+
+    <Test>
     Public Sub AskingShowsTheNameAndActsOnTheChosenButton()
         MySettings.Default.DefaultFileAction = 0
         Dim ask = MyProject.Forms.Open_Passed_File
