@@ -281,7 +281,7 @@ Public Class NPUWindow
         ' Only the last path segment is kept. For example "C:\x\notes.txt" becomes "notes.txt". If
         ' the dialog was cancelled, FileName still holds its previous value. Under Mono the dialog
         ' gives "/" paths once it has been used, so they count as "\" too.
-        currentFile = SaveDialogue.FileName.Replace("/", "\").Split("\")(SaveDialogue.FileName.Replace("/", "\").Split("\").Length - 1)
+        currentFile = GetFile(SaveDialogue.FileName.Replace("/", "\"))
 
         If Text.EndsWith(" (Unsaved)") Then
             Text = Extensions.RemoveEnding(Text, 10)
