@@ -105,6 +105,10 @@ Public Class NPUWindow
             Splash_Screen.ShowInTaskbar = False
             Splash_Screen.Hide()
             Splash_Screen.TopMost = False
+            ' This window becomes the program's main form here. Under Mono the splash, whose window
+            ' ShowInTaskbar recreates while its own Load is still running, keeps its first, destroyed
+            ' window, so its Close raises no HandleDestroyed and the runtime never hands the main form on.
+            My.Application.ApplicationContext.MainForm = Me
             Me.Activate()
             SplashKillTimer.Start()
 

@@ -17,13 +17,11 @@ Public Class StartTests
 
     <Test>
     Public Sub TheSplashsCloseButtonEndsTheProgram()
-        ' The program itself, with a settings folder of its own and a passed file: the splash stays up
-        ' while the file waits for its action (Mono's X11 windows ignore its Opacity of 0).
-        Dim home = Path.Combine(Path.GetTempPath(), "npu-home-" & Guid.NewGuid().ToString("N"))
-        Directory.CreateDirectory(home)
-        Dim start As New ProcessStartInfo("mono", "NotepadUltra.exe ""elsewhere\\note.txt""") With {.UseShellExecute = False, .WorkingDirectory = AppDomain.CurrentDomain.BaseDirectory}
-        start.EnvironmentVariables("HOME") = home
-        Using program = Process.Start(start)
+        ' The program itself, with a settings folder of its own and a passed file: the splash hides while
+        ' the file waits for its action, but under Mono (which ignores its Opacity of 0) the pointer where
+        ' it stands makes its window again, lost as it was in its own Load.
+        XDoTool("mousemove 640 512")
+        Using program = StartProgram(NewHome(), """elsewhere\\note.txt""")
             Dim splash = ""
             Assert.That(WaitFor(Function()
                                     splash = XDoTool("search --onlyvisible --name ""Notepad Ultra is now loading!""").Trim()
@@ -34,6 +32,53 @@ Public Class StartTests
             Assert.That(program.WaitForExit(10000), "the program did not end")
         End Using
     End Sub
+
+    <Test>
+    Public Sub MenusWorkAfterTheSplashHasClosed()
+        Dim home = NewHome()
+        ' The first start asks for the working directory (a message, then the folder picker) and saves it.
+        Using first = StartProgram(home)
+            For Each dialog In {"OK", "Make New Folder"}
+                Assert.That(WaitFor(Function() XDoTool("search --onlyvisible --name ""^" & dialog & "$""") <> "", 30), "no " & dialog)
+                XDoTool("search --onlyvisible --name ""^OK$"" mousemove --window %1 5 5 click 1")
+            Next
+            Assert.That(WaitFor(Function() XDoTool("search --onlyvisible --name ""^Notepad Ultra$""") <> "", 30))
+            first.Kill()
+        End Using
+        ' The second start, as on a desktop: another window on the screen, the pointer away from the splash.
+        Using other As New Form With {.StartPosition = FormStartPosition.Manual, .Bounds = New Rectangle(1235, 855, 40, 40)}, program = StartProgram(home)
+            other.Show()
+            XDoTool("mousemove 1200 800")
+            Dim main = ""
+            Assert.That(WaitFor(Function()
+                                    main = XDoTool("search --onlyvisible --name ""^Notepad Ultra$""").Trim()
+                                    Return main <> ""
+                                End Function, 30), "no main window")
+            Pump(1500)
+            XDoTool("mousemove --window " & main & " 29 15 click 1")
+            Pump(1000)
+            ' File > Refresh File List: the drop-down is owned by the program's main form.
+            XDoTool("mousemove --window " & main & " 108 225 click 1 mousemove 1200 800")
+            Pump(2000)
+            Assert.That(XDoTool("search --onlyvisible --name ""^Notepad Ultra$""").Trim(), [Is].EqualTo(main), "the main window went")
+            program.Kill()
+        End Using
+    End Sub
+
+    ''' <summary>
+    ''' Starts the program itself with a home, and so a settings file, of its own.
+    ''' </summary>
+    Private Function StartProgram(home As String, Optional arguments As String = "") As Process
+        Dim start As New ProcessStartInfo("mono", "NotepadUltra.exe " & arguments) With {.UseShellExecute = False, .WorkingDirectory = AppDomain.CurrentDomain.BaseDirectory}
+        start.EnvironmentVariables("HOME") = home
+        Return Process.Start(start)
+    End Function
+
+    Private Function NewHome() As String
+        Dim home = Path.Combine(Path.GetTempPath(), "npu-home-" & Guid.NewGuid().ToString("N"))
+        Directory.CreateDirectory(home)
+        Return home
+    End Function
 
     Private Function XDoTool(arguments As String) As String
         Dim run = Process.Start(New ProcessStartInfo("xdotool", arguments) With {.UseShellExecute = False, .RedirectStandardOutput = True})
