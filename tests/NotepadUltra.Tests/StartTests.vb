@@ -22,11 +22,8 @@ Public Class StartTests
         ' it stands makes its window again, lost as it was in its own Load.
         XDoTool("mousemove 640 512")
         Using program = StartProgram(NewHome(), """elsewhere\\note.txt""")
-            Dim splash = ""
-            Assert.That(WaitFor(Function()
-                                    splash = XDoTool("search --onlyvisible --name ""Notepad Ultra is now loading!""").Trim()
-                                    Return splash <> ""
-                                End Function, 30), "no splash")
+            Dim splash = WaitForWindow("Notepad Ultra is now loading!")
+            Assert.That(splash, [Is].Not.Empty, "no splash")
             Dim width = CInt(XDoTool("getwindowgeometry --shell " & splash).Split({vbLf}, StringSplitOptions.None).First(Function(l) l.StartsWith("WIDTH=")).Substring(6))
             XDoTool("mousemove --window " & splash & " " & (width - 20) & " 8 click 1")
             Assert.That(program.WaitForExit(10000), "the program did not end")
@@ -39,21 +36,18 @@ Public Class StartTests
         ' The first start asks for the working directory (a message, then the folder picker) and saves it.
         Using first = StartProgram(home)
             For Each dialog In {"OK", "Make New Folder"}
-                Assert.That(WaitFor(Function() XDoTool("search --onlyvisible --name ""^" & dialog & "$""") <> "", 30), "no " & dialog)
+                Assert.That(WaitForWindow("^" & dialog & "$"), [Is].Not.Empty, "no " & dialog)
                 XDoTool("search --onlyvisible --name ""^OK$"" mousemove --window %1 5 5 click 1")
             Next
-            Assert.That(WaitFor(Function() XDoTool("search --onlyvisible --name ""^Notepad Ultra$""") <> "", 30))
+            Assert.That(WaitForWindow("^Notepad Ultra$"), [Is].Not.Empty)
             first.Kill()
         End Using
         ' The second start, as on a desktop: another window on the screen, the pointer away from the splash.
         Using other As New Form With {.StartPosition = FormStartPosition.Manual, .Bounds = New Rectangle(1235, 855, 40, 40)}, program = StartProgram(home)
             other.Show()
             XDoTool("mousemove 1200 800")
-            Dim main = ""
-            Assert.That(WaitFor(Function()
-                                    main = XDoTool("search --onlyvisible --name ""^Notepad Ultra$""").Trim()
-                                    Return main <> ""
-                                End Function, 30), "no main window")
+            Dim main = WaitForWindow("^Notepad Ultra$")
+            Assert.That(main, [Is].Not.Empty, "no main window")
             Pump(1500)
             XDoTool("mousemove --window " & main & " 29 15 click 1")
             Pump(1000)
@@ -78,6 +72,18 @@ Public Class StartTests
         Dim home = Path.Combine(Path.GetTempPath(), "npu-home-" & Guid.NewGuid().ToString("N"))
         Directory.CreateDirectory(home)
         Return home
+    End Function
+
+    ''' <summary>
+    ''' Waits up to 30 s for a visible window whose name matches the pattern; returns its id, or "" if none came.
+    ''' </summary>
+    Private Function WaitForWindow(name As String) As String
+        Dim id = ""
+        WaitFor(Function()
+                    id = XDoTool("search --onlyvisible --name """ & name & """").Trim()
+                    Return id <> ""
+                End Function, 30)
+        Return id
     End Function
 
     Private Function XDoTool(arguments As String) As String
