@@ -7,8 +7,8 @@ Public Class ChangelogViewer
         Redraw()
         ' Paints the "Reading..." placeholder before the blocking file read below.
         Me.Refresh()
-        ' Path is relative to the current working directory.
-        RichTextBox1.Text = My.Computer.FileSystem.ReadAllText("Changelog.txt")
+        ' The changelog sits beside the program, wherever it was started from.
+        RichTextBox1.Text = My.Computer.FileSystem.ReadAllText(IO.Path.Combine(Application.StartupPath, "Changelog.txt"))
     End Sub
     Sub Redraw() Handles Me.ResizeBegin, Me.ResizeEnd, Me.Resize
         RichTextBox1.Width = Me.Width - 20

@@ -1,12 +1,14 @@
 Public Class Find
-    Dim StartBounds As Integer
+    ' One before the text, so the first forward search starts at its first character.
+    Dim StartBounds As Integer = -1
     Dim EndBounds As Integer
     Dim FindOptions As RichTextBoxFinds
     Public Property npu As NPUWindow
     Private Sub FindStuff(sender As Object, e As EventArgs) Handles NextButton.Click, PreviousButton.Click
 
-        ' Zero here means no search has run yet.
-        If EndBounds = 0 Then EndBounds = npu.TextFileHolder.TextLength
+        ' Zero here means no search has run yet. One past the end, so a reverse search, which takes one
+        ' off, still reaches the last character.
+        If EndBounds = 0 Then EndBounds = npu.TextFileHolder.TextLength + 1
 
         If sender.name = "PreviousButton" Then
             FindOptions = RichTextBoxFinds.Reverse Or GetFindSettings()
@@ -79,7 +81,7 @@ Public Class Find
     End Sub
     Private Sub HighlightAllButton_Click(sender As Object, e As EventArgs) Handles HighlightAllButton.Click
 
-        StartBounds = 0
+        StartBounds = -1
         EndBounds = npu.TextFileHolder.TextLength
 
         Dim CurrentIndex As Integer = 0

@@ -13,9 +13,9 @@ Module FindCommon
             End If
             For i As Integer = 0 To FindMeInText.Length - FindMeText.Length - 1
                 For j = 0 To Delimiters.Length - 1
-                    ' A hit needs a delimiter right after the term; the character before it is not
-                    ' checked.
-                    If FindMeInText.Substring(i, FindMeToFindIn.Length + 1) = FindMeToFindIn & Delimiters(j) Then FindMeCount = FindMeCount + 1
+                    ' A hit needs a delimiter right after the term, and the start of the text or a
+                    ' delimiter right before it.
+                    If FindMeInText.Substring(i, FindMeToFindIn.Length + 1) = FindMeToFindIn & Delimiters(j) And (i = 0 OrElse Delimiters.Contains(FindMeInText.Substring(i - 1, 1))) Then FindMeCount = FindMeCount + 1
                 Next
             Next
             Return FindMeCount

@@ -1,5 +1,6 @@
 Public Class FindReplace
-    Dim StartBounds As Integer
+    ' One before the text, so the first forward search starts at its first character.
+    Dim StartBounds As Integer = -1
     Dim EndBounds As Integer
     Dim FindOptions As RichTextBoxFinds
     Public Property npu As NPUWindow
@@ -33,7 +34,9 @@ Public Class FindReplace
     End Sub
 
     Private Sub Button2_Click(sender As Object, e As EventArgs) Handles ViewNextButton.Click
-        If (EndBounds = 0) Then EndBounds = npu.TextFileHolder.TextLength
+        ' One past the end, so a first reverse search, which takes one off, still reaches the last
+        ' character.
+        If (EndBounds = 0) Then EndBounds = npu.TextFileHolder.TextLength + 1
         Dim firstAppearance As Integer
 
 
@@ -101,12 +104,21 @@ Public Class FindReplace
         ' Moves to a match only when the current selection is not one already.
         If (npu.TextFileHolder.SelectedText <> FindMe.Text) Then ViewNextButton.PerformClick()
         If FindStatus.Text <> "Found 0 results" Then npu.TextFileHolder.SelectedText = ReplaceWithMe.Text
+        ' The next search starts after the replacement, so the search text inside it is not found
+        ' again.
+        StartBounds = npu.TextFileHolder.SelectionStart - 1
     End Sub
 
     Private Sub ReplaceAllButton_Click(sender As Object, e As EventArgs) Handles ReplaceAllButton.Click
+        ' Each match there is now is replaced once: a replacement holding the search text would
+        ' otherwise keep the count above zero for ever.
+        Dim remaining As Integer = CountFindMeAppearances()
         While (FindStatus.Text <> "Found 0 results")
             If (npu.TextFileHolder.SelectedText <> FindMe.Text) Then ViewNextButton.PerformClick()
             If (FindStatus.Text <> "Found 0 results") Then npu.TextFileHolder.SelectedText = ReplaceWithMe.Text
+            StartBounds = npu.TextFileHolder.SelectionStart - 1
+            remaining -= 1
+            If remaining <= 0 Then Exit While
         End While
         ResetFormatting()
     End Sub

@@ -233,6 +233,7 @@ Public Class NPUWindow
         If NewFile = True Then
             Me.Enabled = True
             SaveAsToolStripMenuItem_Click(sender, e)
+            BaseDirWatchReenabler.Start()
         Else
             StatStatus.Text = "Saving..."
 
@@ -242,15 +243,24 @@ Public Class NPUWindow
             If unableToDetermineEncType = True Then
                 encType = System.Text.Encoding.UTF8
             End If
-            My.Computer.FileSystem.WriteAllText(basedir & currentFile, TextFileHolder.Text, False, encType)
-            Dim fullCommand = npuLocation + "/dependencies/unix2dos.exe"
-            Dim args = """" + basedir + currentFile + """"
-            Dim info As New ProcessStartInfo(fullCommand, args)
-            info.WindowStyle = ProcessWindowStyle.Hidden
-            Dim convertProcess As Process = Process.Start(info)
-            ' Waiting for the converter to exit, and then for the file to exist, means the file is
-            ' complete on disk before the window is re-enabled.
-            convertProcess.WaitForExit()
+            Try
+                My.Computer.FileSystem.WriteAllText(basedir & currentFile, TextFileHolder.Text, False, encType)
+                Dim fullCommand = npuLocation + "/dependencies/unix2dos.exe"
+                Dim args = """" + basedir + currentFile + """"
+                Dim info As New ProcessStartInfo(fullCommand, args)
+                info.WindowStyle = ProcessWindowStyle.Hidden
+                Dim convertProcess As Process = Process.Start(info)
+                ' Waiting for the converter to exit, and then for the file to exist, means the file is
+                ' complete on disk before the window is re-enabled.
+                convertProcess.WaitForExit()
+            Catch ex As Exception
+                ' A read-only file or a missing converter: the window and the watcher come back, and
+                ' the text stays unsaved.
+                Notify("Failed to save file!", 1)
+                Me.Enabled = True
+                BaseDirWatchReenabler.Start()
+                Exit Sub
+            End Try
             While Not My.Computer.FileSystem.FileExists(basedir & currentFile)
                 Thread.Sleep(25)
             End While
@@ -278,14 +288,18 @@ Public Class NPUWindow
             encType = Encoding.UTF8
         End If
 
-        If SaveDialogue.ShowDialog = Windows.Forms.DialogResult.OK Then
-            My.Computer.FileSystem.WriteAllText(SaveDialogue.FileName, TextFileHolder.Text, False, encType)
-            StatStatus.Text = "Saving..."
-        End If
-        ' Only the last path segment is kept. For example "C:\x\notes.txt" becomes "notes.txt". If
-        ' the dialog was cancelled, FileName still holds its previous value. Under Mono the dialog
-        ' gives "/" paths once it has been used, so they count as "\" too.
+        ' A cancelled dialog leaves the file, its name and the unsaved mark as they were.
+        If SaveDialogue.ShowDialog <> Windows.Forms.DialogResult.OK Then Exit Sub
+        My.Computer.FileSystem.WriteAllText(SaveDialogue.FileName, TextFileHolder.Text, False, encType)
+        StatStatus.Text = "Saving..."
+        ' Only the last path segment is kept. For example "C:\x\notes.txt" becomes "notes.txt". Under
+        ' Mono the dialog gives "/" paths once it has been used, so they count as "\" too.
         currentFile = GetFile(SaveDialogue.FileName.Replace("/", "\"))
+        ' A file saved in another folder is none of basedir's: there is no current file then, and the
+        ' next Save asks for a place again.
+        If SaveDialogue.FileName.Replace("/", "\") <> basedir & currentFile Then currentFile = ""
+        NewFile = (currentFile = "")
+        unsaved = False
 
         If Text.EndsWith(" (Unsaved)") Then
             Text = Extensions.RemoveEnding(Text, 10)
@@ -433,8 +447,11 @@ Public Class NPUWindow
     End Sub
 
     Private Sub SHOWRECENTSHEREToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles SHOWRECENTSHEREToolStripMenuItem.Click
+        ' A cancelled picker leaves the folder and the file as they were. Otherwise the text is no
+        ' longer one of basedir's files, so Save asks where to put it.
+        If FolderPicker.ShowDialog() <> DialogResult.OK Then Exit Sub
         currentFile = ""
-        FolderPicker.ShowDialog()
+        NewFile = True
         basedir = FolderPicker.SelectedPath
         updateFilePicker()
     End Sub
@@ -480,6 +497,9 @@ Public Class NPUWindow
             ' giving "\\scoD\:C", and the doubled backslash collapses to "\scoD\:C". Reversed
             ' back, that is "C:\Docs\". This relies on basedir ending in "\".
             basedir = StrReverse(Replace(Replace(StrReverse(basedir), StrReverse(basedir.Split("\")(basedir.Split("\").Length - 2)), "", 1, 1), "\\", "\", 1, 1))
+            ' The text is no longer one of basedir's files, so Save asks where to put it.
+            currentFile = ""
+            NewFile = True
         Else
             Notify("Already at root!", 2)
         End If
@@ -694,6 +714,11 @@ Public Class NPUWindow
                 End If
             Next
             If resumeEdit = True Then
+                ' The reload that the selection starts ends after an await: the edits go back once it
+                ' has.
+                While Not Enabled
+                    Application.DoEvents()
+                End While
                 TextFileHolder.Text = holder
                 unsaved = True
                 Text = Text & " (Unsaved)"
@@ -1011,8 +1036,9 @@ Public Class NPUWindow
                 If unableToDetermineEncType = True Then
                     Notify("Couldn't determine file encoding! Saving will convert to UTF-8.", 2)
                 End If
+                Dim reader As StreamReader = Nothing
                 Try
-                    Dim reader As New StreamReader(filePath, encType)
+                    reader = New StreamReader(filePath, encType)
                     ' If the read is still running after LoadTimeWarningTimer's interval (10000
                     ' ms), the load-time warning window appears.
                     LoadTimeWarningTimer.Start()
@@ -1032,6 +1058,7 @@ Public Class NPUWindow
                     Me.Cursor = Cursors.Default
                     Me.Enabled = True
                 Catch ex As Exception
+                    reader?.Close()
                     Notify("Failed to load file!", 1)
                     Me.Cursor = Cursors.Default
                     Me.Enabled = True

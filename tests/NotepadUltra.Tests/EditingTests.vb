@@ -27,8 +27,8 @@ Public Class EditingTests
     Public Sub FindCountsFollowMatchCaseAndWholeWord()
         Dim find = OpenFind()
         find.FindMe.Text = "cat"
-        ' Whole Word needs a delimiter after the term only: "bobcat" before a line end counts, "cats" not.
-        For Each setting In {(False, False, 5), (True, False, 4), (False, True, 4), (True, True, 3)}
+        ' Whole Word needs a delimiter or the text's edge on both sides: "bobcat" and "cats" do not count.
+        For Each setting In {(False, False, 5), (True, False, 4), (False, True, 3), (True, True, 2)}
             find.MatchCaseCheckbox.Checked = setting.Item1
             find.WholeWordCheckbox.Checked = setting.Item2
             find.NextButton.PerformClick()
@@ -49,6 +49,10 @@ Public Class EditingTests
         find.FindMe.Text = "ca"
         find.NextButton.PerformClick()
         Assert.That(find.FindStatus.Text, [Is].EqualTo("Found 0 results"))
+        ' A line end is a word end.
+        find.FindMe.Text = "bobcat"
+        find.NextButton.PerformClick()
+        Assert.That(find.FindStatus.Text, [Is].EqualTo("Found 1 result"))
     End Sub
 
     <Test>
@@ -72,9 +76,12 @@ Public Class EditingTests
 
     <Test>
     Public Sub ReplaceOnceReplacesTheNextMatch()
-        Dim replace = OpenReplace("dog")
+        Dim replace = OpenReplace("bobcat")
         replace.ReplaceOnceButton.PerformClick()
-        Assert.That(Window.TextFileHolder.Text, [Is].EqualTo("Cat sat, dog! bobcat" & vbLf & "cat cats"))
+        Assert.That(Window.TextFileHolder.Text, [Is].EqualTo("bobcat sat, cat! bobcat" & vbLf & "cat cats"))
+        ' The next match is found after the replacement, not inside it.
+        replace.ReplaceOnceButton.PerformClick()
+        Assert.That(Window.TextFileHolder.Text, [Is].EqualTo("bobcat sat, bobcat! bobcat" & vbLf & "cat cats"))
     End Sub
 
     <Test>
@@ -86,13 +93,21 @@ Public Class EditingTests
     End Sub
 
     <Test>
+    Public Sub ReplaceAllReplacesEachMatchOnceWhenTheReplacementHoldsIt()
+        Dim replace = OpenReplace("wildcat")
+        replace.MatchCaseCheckBox.Checked = True
+        replace.ReplaceAllButton.PerformClick()
+        Assert.That(Window.TextFileHolder.Text, [Is].EqualTo("Cat sat, wildcat! bobwildcat" & vbLf & "wildcat wildcats"))
+    End Sub
+
+    <Test>
     Public Sub ViewNextBackwardsFindsTheEarlierMatch()
         Dim replace = OpenReplace("")
         replace.ViewNextButton.PerformClick()
         replace.ViewNextButton.PerformClick()
         replace.BackwardsRadio.Checked = True
         replace.ViewNextButton.PerformClick()
-        Assert.That(Window.TextFileHolder.SelectionStart, [Is].EqualTo(9))
+        Assert.That(Window.TextFileHolder.SelectionStart, [Is].EqualTo(0))
     End Sub
 
     <Test>

@@ -39,6 +39,33 @@ Public Class FileTests
     End Sub
 
     <Test>
+    Public Sub ASaveThatFailsLeavesTheWindowUsableAndTheTextUnsaved()
+        OpenWindow("a.txt")
+        SelectEntry("a.txt")
+        Window.TextFileHolder.Text = "edited"
+        Window.unsavedCheck()
+        ' No converter where the program looks for it.
+        GetType(NPUWindow).GetField("npuLocation", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).SetValue(Window, Docs)
+        Window.SaveToolStripMenuItem.PerformClick()
+        Assert.That(Window.Enabled)
+        Assert.That(Window.Text, [Is].EqualTo("Notepad Ultra: a.txt (Unsaved)"))
+        Assert.That(WaitFor(Function() Window.BaseDirWatch.EnableRaisingEvents), "the watcher stayed off")
+        Assert.That(WaitFor(Function() Window.Notification.Text = "Failed to save file!"))
+    End Sub
+
+    <Test>
+    Public Sub EditsStayWhenTheListIsRefreshed()
+        OpenWindow("a.txt")
+        SelectEntry("a.txt")
+        Window.TextFileHolder.Text = "edited"
+        Window.unsavedCheck()
+        Window.RefreshFileList.PerformClick()
+        Pump(500)
+        Assert.That(Window.TextFileHolder.Text, [Is].EqualTo("edited"))
+        Assert.That(Window.Text, [Is].EqualTo("Notepad Ultra: a.txt (Unsaved)"))
+    End Sub
+
+    <Test>
     Public Sub SwitchingAwayFromAnEditedFileAsksToSaveIt()
         OpenWindow("a.txt", "b.txt")
         SelectEntry("a.txt")
@@ -56,6 +83,7 @@ Public Class FileTests
         OpenWindow("a.txt")
         Window.NewToolStripMenuItem.PerformClick()
         Window.TextFileHolder.Text = "fresh"
+        Window.unsavedCheck()
         ' Under Mono the dialog gives "/" paths.
         Window.SaveDialogue.FileName = DocPath("fresh.txt")
         Answer("Save")
@@ -66,6 +94,28 @@ Public Class FileTests
         Window.TextFileHolder.Text = "saved again"
         Window.SaveToolStripMenuItem.PerformClick()
         Assert.That(File.ReadAllText(DocPath("fresh.txt")), [Is].EqualTo("saved again"))
+    End Sub
+
+    <Test>
+    Public Sub SaveAsCancelledOrIntoAnotherFolderKeepsSaveToTheRightPlace()
+        OpenWindow("a.txt")
+        SelectEntry("a.txt")
+        Window.TextFileHolder.Text = "edited"
+        Window.unsavedCheck()
+        Answer("Cancel")
+        Window.SaveAsToolStripMenuItem.PerformClick()
+        Assert.That(Window.Text, [Is].EqualTo("Notepad Ultra: a.txt (Unsaved)"))
+        Window.SaveToolStripMenuItem.PerformClick()
+        Assert.That(File.ReadAllText(DocPath("a.txt")), [Is].EqualTo("edited"))
+        ' Saved in another folder, the text has no file of the working folder: Save asks again.
+        Directory.CreateDirectory(DocPath("other"))
+        Window.SaveDialogue.FileName = Path.Combine(Docs, "other", "b.txt")
+        Answer("Save")
+        Window.SaveAsToolStripMenuItem.PerformClick()
+        Dim asked = Answer("Cancel")
+        Window.SaveToolStripMenuItem.PerformClick()
+        Assert.That(asked.Count, [Is].EqualTo(1))
+        Assert.That(File.Exists(DocPath("b.txt")), [Is].False)
     End Sub
 
     <Test>

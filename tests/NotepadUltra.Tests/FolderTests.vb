@@ -28,6 +28,22 @@ Public Class FolderTests
     End Sub
 
     <Test>
+    Public Sub SavingAfterGoingUpAsksWhereToSave()
+        NewDocs()
+        Dim inner = Path.Combine(Docs, "sub")
+        Directory.CreateDirectory(inner)
+        File.WriteAllText(Path.Combine(inner, "inner.txt"), "")
+        MySettings.Default.WorkingDirectory = inner
+        ShowWindow()
+        SelectEntry("inner.txt")
+        Window.GoUpToolStripMenuItem1.PerformClick()
+        Dim asked = Answer("Cancel")
+        Window.SaveToolStripMenuItem.PerformClick()
+        Assert.That(asked.Count, [Is].EqualTo(1))
+        Assert.That(File.Exists(Path.Combine(Docs, "inner.txt")), [Is].False)
+    End Sub
+
+    <Test>
     Public Sub GoingUpStopsAtTheRoot()
         OpenWindow()
         For Each level In Docs.Split({"/"c}, StringSplitOptions.RemoveEmptyEntries)
@@ -69,6 +85,9 @@ Public Class FolderTests
         Directory.CreateDirectory(other)
         File.WriteAllText(Path.Combine(other, "b.txt"), "")
         Window.FolderPicker.SelectedPath = other
+        Answer("Cancel")
+        Window.ChangeToolStripMenuItem.PerformClick()
+        Assert.That(Entries(), [Is].EqualTo({" ..\", " other\", "a.txt"}))
         Answer("OK")
         Window.ChangeToolStripMenuItem.PerformClick()
         Assert.That(Entries(), [Is].EqualTo({" ..\", "b.txt"}))
