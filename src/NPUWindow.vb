@@ -294,10 +294,11 @@ Public Class NPUWindow
         StatStatus.Text = "Saving..."
         ' Only the last path segment is kept. For example "C:\x\notes.txt" becomes "notes.txt". Under
         ' Mono the dialog gives "/" paths once it has been used, so they count as "\" too.
-        currentFile = GetFile(SaveDialogue.FileName.Replace("/", "\"))
+        Dim savedPath = SaveDialogue.FileName.Replace("/", "\")
+        currentFile = GetFile(savedPath)
         ' A file saved in another folder is none of basedir's: there is no current file then, and the
         ' next Save asks for a place again.
-        If SaveDialogue.FileName.Replace("/", "\") <> basedir & currentFile Then currentFile = ""
+        If savedPath <> basedir & currentFile Then currentFile = ""
         NewFile = (currentFile = "")
         unsaved = False
 

@@ -86,14 +86,7 @@ Public Class EditingTests
 
     <Test>
     Public Sub ReplaceAllReplacesEveryMatch()
-        Dim replace = OpenReplace("dog")
-        replace.MatchCaseCheckBox.Checked = True
-        replace.ReplaceAllButton.PerformClick()
-        Assert.That(Window.TextFileHolder.Text, [Is].EqualTo("Cat sat, dog! bobdog" & vbLf & "dog dogs"))
-    End Sub
-
-    <Test>
-    Public Sub ReplaceAllReplacesEachMatchOnceWhenTheReplacementHoldsIt()
+        ' The replacement holds the search text, and each match is still replaced once.
         Dim replace = OpenReplace("wildcat")
         replace.MatchCaseCheckBox.Checked = True
         replace.ReplaceAllButton.PerformClick()
