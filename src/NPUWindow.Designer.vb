@@ -109,7 +109,7 @@ Partial Class NPUWindow
         Me.Throbber = New System.Windows.Forms.ToolStripProgressBar()
         Me.Spacer = New System.Windows.Forms.ToolStripStatusLabel()
         Me.Notification = New System.Windows.Forms.ToolStripStatusLabel()
-        Me.chocolatePuddingOvenTimer = New System.Windows.Forms.Timer(Me.components)
+        Me.MoveTransparencyTimer = New System.Windows.Forms.Timer(Me.components)
         Me.FolderPicker = New System.Windows.Forms.FolderBrowserDialog()
         Me.ShowNotificationTimer = New System.Windows.Forms.Timer(Me.components)
         Me.BaseDirWatch = New System.IO.FileSystemWatcher()
@@ -708,9 +708,9 @@ Partial Class NPUWindow
         Me.Notification.Text = "Notification! 0u0"
         Me.Notification.Visible = False
         '
-        'chocolatePuddingOvenTimer
+        'MoveTransparencyTimer
         '
-        Me.chocolatePuddingOvenTimer.Interval = 250
+        Me.MoveTransparencyTimer.Interval = 250
         '
         'ShowNotificationTimer
         '
@@ -828,7 +828,7 @@ Partial Class NPUWindow
     Friend WithEvents WordCountToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents StatusBar As System.Windows.Forms.StatusStrip
     Friend WithEvents StatChars As System.Windows.Forms.ToolStripStatusLabel
-    Friend WithEvents chocolatePuddingOvenTimer As System.Windows.Forms.Timer
+    Friend WithEvents MoveTransparencyTimer As System.Windows.Forms.Timer
     Friend WithEvents StatDirectory As System.Windows.Forms.ToolStripSplitButton
     Friend WithEvents RestartToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents EDocumentsToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem

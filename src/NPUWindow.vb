@@ -79,7 +79,7 @@ Public Class NPUWindow
             Find.npu = Me
             FindReplace.npu = Me
             npu = Me
-            chocolatePuddingOvenTimer.Start()
+            MoveTransparencyTimer.Start()
             SaveDialogue.InitialDirectory = basedir
             FontPicker.Font = TextFileHolder.Font
             redraw()
@@ -401,17 +401,17 @@ Public Class NPUWindow
         If My.Settings.MoveTransparency = True Then
             Opacity = 0.5
         End If
-        If IsNothing(chocolatePuddingOvenTimer) = False Then
-            chocolatePuddingOvenTimer.Stop()
-            chocolatePuddingOvenTimer.Start()
+        If IsNothing(MoveTransparencyTimer) = False Then
+            MoveTransparencyTimer.Stop()
+            MoveTransparencyTimer.Start()
         Else
             Opacity = 1
         End If
     End Sub
 
-    Private Sub chocolatePuddingOvenTimer_Tick(sender As Object, e As EventArgs) Handles chocolatePuddingOvenTimer.Tick
+    Private Sub MoveTransparencyTimer_Tick(sender As Object, e As EventArgs) Handles MoveTransparencyTimer.Tick
         Opacity = 1
-        chocolatePuddingOvenTimer.Stop()
+        MoveTransparencyTimer.Stop()
     End Sub
 
     Private Sub ToolStripSplitButton1_ButtonClick(sender As Object, e As EventArgs) Handles StatDirectory.ButtonClick
