@@ -40,7 +40,7 @@ Partial Class NPUWindow
         Me.EDocumentsToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.ToolStripSeparator5 = New System.Windows.Forms.ToolStripSeparator()
         Me.GoUpToolStripMenuItem1 = New System.Windows.Forms.ToolStripMenuItem()
-        Me.SHOWRECENTSHEREToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.OtherToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.SaveToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.SaveAsToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.DeleteToolStripMenuItem2 = New System.Windows.Forms.ToolStripMenuItem()
@@ -218,7 +218,7 @@ Partial Class NPUWindow
         '
         'OpenToolStripMenuItem
         '
-        Me.OpenToolStripMenuItem.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.OneDriveTextFilesToolStripMenuItem, Me.EDocumentsToolStripMenuItem, Me.ToolStripSeparator5, Me.GoUpToolStripMenuItem1, Me.SHOWRECENTSHEREToolStripMenuItem})
+        Me.OpenToolStripMenuItem.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.OneDriveTextFilesToolStripMenuItem, Me.EDocumentsToolStripMenuItem, Me.ToolStripSeparator5, Me.GoUpToolStripMenuItem1, Me.OtherToolStripMenuItem})
         Me.OpenToolStripMenuItem.Name = "OpenToolStripMenuItem"
         Me.OpenToolStripMenuItem.Size = New System.Drawing.Size(248, 26)
         Me.OpenToolStripMenuItem.Text = "Set Working Directory..."
@@ -247,11 +247,11 @@ Partial Class NPUWindow
         Me.GoUpToolStripMenuItem1.Size = New System.Drawing.Size(356, 26)
         Me.GoUpToolStripMenuItem1.Text = "Go Up"
         '
-        'SHOWRECENTSHEREToolStripMenuItem
+        'OtherToolStripMenuItem
         '
-        Me.SHOWRECENTSHEREToolStripMenuItem.Name = "SHOWRECENTSHEREToolStripMenuItem"
-        Me.SHOWRECENTSHEREToolStripMenuItem.Size = New System.Drawing.Size(356, 26)
-        Me.SHOWRECENTSHEREToolStripMenuItem.Text = "Other..."
+        Me.OtherToolStripMenuItem.Name = "OtherToolStripMenuItem"
+        Me.OtherToolStripMenuItem.Size = New System.Drawing.Size(356, 26)
+        Me.OtherToolStripMenuItem.Text = "Other..."
         '
         'SaveToolStripMenuItem
         '
@@ -821,7 +821,7 @@ Partial Class NPUWindow
     Friend WithEvents SaveDialogue As System.Windows.Forms.SaveFileDialog
     Friend WithEvents OneDriveTextFilesToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents ToolStripSeparator5 As System.Windows.Forms.ToolStripSeparator
-    Friend WithEvents SHOWRECENTSHEREToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents OtherToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents FontPicker As System.Windows.Forms.FontDialog
     Friend WithEvents ThemeToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents TimeDateToolStripMenuItem1 As System.Windows.Forms.ToolStripMenuItem

@@ -447,7 +447,7 @@ Public Class NPUWindow
         End If
     End Sub
 
-    Private Sub SHOWRECENTSHEREToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles SHOWRECENTSHEREToolStripMenuItem.Click
+    Private Sub OtherToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles OtherToolStripMenuItem.Click
         ' A cancelled picker leaves the folder and the file as they were. Otherwise the text is no
         ' longer one of basedir's files, so Save asks where to put it.
         If FolderPicker.ShowDialog() <> DialogResult.OK Then Exit Sub
@@ -458,7 +458,7 @@ Public Class NPUWindow
     End Sub
 
     Private Sub ChangeToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles ChangeToolStripMenuItem.Click
-        SHOWRECENTSHEREToolStripMenuItem_Click(sender, e)
+        OtherToolStripMenuItem_Click(sender, e)
     End Sub
 
     Private Sub UndoToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles UndoToolStripMenuItem.Click
