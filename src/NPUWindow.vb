@@ -59,7 +59,7 @@ Public Class NPUWindow
     ''' <summary>
     ''' This is a first-in, first-out queue drained by ShowNotificationTimer, one notice per tick.
     ''' </summary>
-    Dim notifyStack As New Queue(Of Extensions.Notification)
+    Dim notifyQueue As New Queue(Of Extensions.Notification)
     Dim basedirectory As String
     Dim newfilebg As Boolean = False
     Dim ShowRightClick As Boolean
@@ -647,7 +647,7 @@ Public Class NPUWindow
             .Text = notifyText,
             .Category = category
         }
-        notifyStack.Enqueue(newNotice)
+        notifyQueue.Enqueue(newNotice)
         ShowNotificationTimer.Start()
     End Sub
 
@@ -657,12 +657,12 @@ Public Class NPUWindow
     ''' goes back to 1 ms.
     ''' </summary>
     Private Sub ShowNotificationTimer_Tick(sender As Object, e As EventArgs) Handles ShowNotificationTimer.Tick
-        If notifyStack.Count = 0 Then
+        If notifyQueue.Count = 0 Then
             ShowNotificationTimer.Stop()
             Notification.Visible = False
             ShowNotificationTimer.Interval = 1
         Else
-            Dim notice As Extensions.Notification = notifyStack.Dequeue()
+            Dim notice As Extensions.Notification = notifyQueue.Dequeue()
             Notification.Text = notice.Text
             ShowNotificationTimer.Interval = 3000
 
