@@ -33,7 +33,7 @@ Public Class FindReplace
 
     End Sub
 
-    Private Sub Button2_Click(sender As Object, e As EventArgs) Handles ViewNextButton.Click
+    Private Sub ViewNextButton_Click(sender As Object, e As EventArgs) Handles ViewNextButton.Click
         ' One past the end, so a first reverse search, which takes one off, still reaches the last
         ' character.
         If (EndBounds = 0) Then EndBounds = npu.TextFileHolder.TextLength + 1

@@ -69,7 +69,7 @@ Public Class NPUWindow
     ''' The Finally block runs even when setup throws, so the settings, the theme, the splash
     ''' shutdown and any passed-in file are still applied.
     ''' </summary>
-    Private Sub Form1_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+    Private Sub NPUWindow_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         ' Set first so the file-only menu items start disabled before anything else runs.
         NewFile = True
         SetDefaultThemes()
@@ -414,7 +414,7 @@ Public Class NPUWindow
         MoveTransparencyTimer.Stop()
     End Sub
 
-    Private Sub ToolStripSplitButton1_ButtonClick(sender As Object, e As EventArgs) Handles StatDirectory.ButtonClick
+    Private Sub StatDirectory_ButtonClick(sender As Object, e As EventArgs) Handles StatDirectory.ButtonClick
         Process.Start(basedir)
     End Sub
 
@@ -845,7 +845,7 @@ Public Class NPUWindow
         End If
     End Sub
 
-    Private Sub PrintDocument1_BeginPrint(sender As Object, e As System.Drawing.Printing.PrintEventArgs) Handles PrintDocumentThingy.BeginPrint
+    Private Sub PrintDocumentThingy_BeginPrint(sender As Object, e As System.Drawing.Printing.PrintEventArgs) Handles PrintDocumentThingy.BeginPrint
         checkPrint = 0
     End Sub
 
@@ -854,7 +854,7 @@ Public Class NPUWindow
     ''' from it. BeginPrint resets the index to 0, so the preview and the real print each start at
     ''' the beginning.
     ''' </summary>
-    Private Sub PrintDocument1_PrintPage(sender As Object, e As System.Drawing.Printing.PrintPageEventArgs) Handles PrintDocumentThingy.PrintPage
+    Private Sub PrintDocumentThingy_PrintPage(sender As Object, e As System.Drawing.Printing.PrintPageEventArgs) Handles PrintDocumentThingy.PrintPage
         checkPrint = TextFileHolder.Print(checkPrint, TextFileHolder.TextLength, e)
 
         ' Check for more pages
@@ -904,7 +904,7 @@ Public Class NPUWindow
         End Select
     End Function
 
-    Private Sub LoadTimeWarning_Tick(sender As Object, e As EventArgs) Handles LoadTimeWarningTimer.Tick
+    Private Sub LoadTimeWarningTimer_Tick(sender As Object, e As EventArgs) Handles LoadTimeWarningTimer.Tick
         LoadTimeWarning.Show()
         LoadTimeWarningTimer.Stop()
     End Sub
@@ -959,7 +959,7 @@ Public Class NPUWindow
     ''' or in reselectCurrentFile) raises this event. Entries with a leading space are folders or "
     ''' ..\". Plain entries are file names relative to basedir.
     ''' </summary>
-    Private Async Sub ListBox1_SelectedIndexChanged(sender As Object, e As EventArgs) Handles FilePicker.SelectedIndexChanged
+    Private Async Sub FilePicker_SelectedIndexChanged(sender As Object, e As EventArgs) Handles FilePicker.SelectedIndexChanged
         ' Any pending save must happen before currentFile moves to the new selection. The watcher
         ' stays off so the save does not refresh the list mid-switch. Save re-arms it through
         ' BaseDirWatchReenabler, and the No branch re-arms it here.
