@@ -23,8 +23,6 @@ Public Class Find
             StartBounds += 1
         End If
 
-        Dim findme5 As String() = {FindMe.Text.ToLower}
-
         ' The Replace only corrects the plural for exactly one match.
         FindStatus.Text = ("Found " & CountFindMeAppearances() & " results").Replace("Found 1 results", "Found 1 result")
 
@@ -96,8 +94,8 @@ Public Class Find
                 CurrentIndex = (npu.TextFileHolder.Find(FindMe.Text, CurrentIndex, npu.TextFileHolder.TextLength, RichTextBoxFinds.None)) + 1
             End While
         Catch ex As Exception
-            Dim findme5 As String() = {FindMe.Text.ToLower}
-            FindStatus.Text = ("Found " & (npu.TextFileHolder.Text.ToString.ToLower.Split(findme5, StringSplitOptions.None).Length) - 1 & " results").Replace("Found 1 results", "Found 1 result")
+            Dim lowerCaseFindMe As String() = {FindMe.Text.ToLower}
+            FindStatus.Text = ("Found " & (npu.TextFileHolder.Text.ToString.ToLower.Split(lowerCaseFindMe, StringSplitOptions.None).Length) - 1 & " results").Replace("Found 1 results", "Found 1 result")
         End Try
     End Sub
 
@@ -118,22 +116,22 @@ Public Class Find
     End Function
 
     Public Function CountFindMeAppearances()
-        Dim findme5 As String() = {FindMe.Text.ToLower}
+        Dim lowerCaseFindMe As String() = {FindMe.Text.ToLower}
 
         Select Case GetFindSettings()
             Case 0 'Ignore case, partial word
                 ' Splitting on the term gives one more piece than there are matches. For example,
                 ' "a b a" split on "a" gives 3 pieces, so 2 matches.
-                Return (npu.TextFileHolder.Text.ToString.ToLower.Split(findme5, StringSplitOptions.None).Length) - 1
+                Return (npu.TextFileHolder.Text.ToString.ToLower.Split(lowerCaseFindMe, StringSplitOptions.None).Length) - 1
             Case 2 'Ignore case, whole word
                 Return FindCommon.CountWholeWordFindMeAppearances(FindMe.Text, FindOptions, False)
             Case 4 'Match case, partial word
-                Dim findme1 As String() = {FindMe.Text}
-                Return (npu.TextFileHolder.Text.ToString.Split(findme1, StringSplitOptions.None).Length) - 1
+                Dim exactFindMe As String() = {FindMe.Text}
+                Return (npu.TextFileHolder.Text.ToString.Split(exactFindMe, StringSplitOptions.None).Length) - 1
             Case 6 'Match case, whole word
                 Return FindCommon.CountWholeWordFindMeAppearances(FindMe.Text, FindOptions, True)
             Case Else
-                Return (npu.TextFileHolder.Text.ToString.ToLower.Split(findme5, StringSplitOptions.None).Length) - 1
+                Return (npu.TextFileHolder.Text.ToString.ToLower.Split(lowerCaseFindMe, StringSplitOptions.None).Length) - 1
         End Select
 
     End Function

@@ -532,20 +532,20 @@ Public Class NPUWindow
         Dim output As String = typeProcess.StandardOutput.ReadToEnd()
         typeProcess.WaitForExit()
 
-        Dim process2 As New Process
-        process2.StartInfo.UseShellExecute = False
-        process2.StartInfo.RedirectStandardOutput = True
-        process2.StartInfo.FileName = "dependencies/file/bin/file.exe"
-        process2.StartInfo.CreateNoWindow = True
-        process2.StartInfo.Arguments = "-b --mime-encoding """ + basedir + currentFile + """"
-        process2.Start()
-        Dim output2 As String = process2.StandardOutput.ReadToEnd()
-        process2.WaitForExit()
+        Dim encodingProcess As New Process
+        encodingProcess.StartInfo.UseShellExecute = False
+        encodingProcess.StartInfo.RedirectStandardOutput = True
+        encodingProcess.StartInfo.FileName = "dependencies/file/bin/file.exe"
+        encodingProcess.StartInfo.CreateNoWindow = True
+        encodingProcess.StartInfo.Arguments = "-b --mime-encoding """ + basedir + currentFile + """"
+        encodingProcess.Start()
+        Dim encodingOutput As String = encodingProcess.StandardOutput.ReadToEnd()
+        encodingProcess.WaitForExit()
 
         ' encType is Nothing until a file has been loaded or saved, and GetByteCount then throws a
         ' null reference, which the first branch reports.
         Try
-            MsgBox("Detected type: " & output & "Detected encoding: " & output2 & "Approximate file size (upon save): " & encType.GetByteCount(TextFileHolder.Text) & " Bytes" & ControlChars.NewLine & "Creation date: " & My.Computer.FileSystem.GetFileInfo(basedir & currentFile).CreationTime)
+            MsgBox("Detected type: " & output & "Detected encoding: " & encodingOutput & "Approximate file size (upon save): " & encType.GetByteCount(TextFileHolder.Text) & " Bytes" & ControlChars.NewLine & "Creation date: " & My.Computer.FileSystem.GetFileInfo(basedir & currentFile).CreationTime)
         Catch ex As Exception
             If ex.Message = "Object reference not set to an instance of an object." Then
                 MsgBox("Failed to get file info: " & ex.Message & ControlChars.NewLine & "This almost certainly means that the file does not exist.")
