@@ -95,7 +95,7 @@ Public Class Find
             End While
         Catch ex As Exception
             Dim lowerCaseFindMe As String() = {FindMe.Text.ToLower}
-            FindStatus.Text = ("Found " & (npu.TextFileHolder.Text.ToString.ToLower.Split(lowerCaseFindMe, StringSplitOptions.None).Length) - 1 & " results").Replace("Found 1 results", "Found 1 result")
+            FindStatus.Text = ("Found " & (npu.TextFileHolder.Text.ToLower.Split(lowerCaseFindMe, StringSplitOptions.None).Length) - 1 & " results").Replace("Found 1 results", "Found 1 result")
         End Try
     End Sub
 
@@ -122,16 +122,16 @@ Public Class Find
             Case 0 'Ignore case, partial word
                 ' Splitting on the term gives one more piece than there are matches. For example,
                 ' "a b a" split on "a" gives 3 pieces, so 2 matches.
-                Return (npu.TextFileHolder.Text.ToString.ToLower.Split(lowerCaseFindMe, StringSplitOptions.None).Length) - 1
+                Return (npu.TextFileHolder.Text.ToLower.Split(lowerCaseFindMe, StringSplitOptions.None).Length) - 1
             Case 2 'Ignore case, whole word
                 Return FindCommon.CountWholeWordFindMeAppearances(FindMe.Text, FindOptions, False)
             Case 4 'Match case, partial word
                 Dim exactFindMe As String() = {FindMe.Text}
-                Return (npu.TextFileHolder.Text.ToString.Split(exactFindMe, StringSplitOptions.None).Length) - 1
+                Return (npu.TextFileHolder.Text.Split(exactFindMe, StringSplitOptions.None).Length) - 1
             Case 6 'Match case, whole word
                 Return FindCommon.CountWholeWordFindMeAppearances(FindMe.Text, FindOptions, True)
             Case Else
-                Return (npu.TextFileHolder.Text.ToString.ToLower.Split(lowerCaseFindMe, StringSplitOptions.None).Length) - 1
+                Return (npu.TextFileHolder.Text.ToLower.Split(lowerCaseFindMe, StringSplitOptions.None).Length) - 1
         End Select
 
     End Function

@@ -26,7 +26,7 @@ Public Class FindReplace
 
             ' Splitting on the search text counts non-overlapping, case-insensitive matches. For
             ' example, "aXa" split on "a" gives 3 parts, which is 2 matches.
-            FindStatus.Text = ("Found " & npu.TextFileHolder.Text.ToString.ToLower.Split(New String() {FindMe.Text.ToLower}, StringSplitOptions.None).Length - 1 & " results").Replace("Found 1 results", "Found 1 result")
+            FindStatus.Text = ("Found " & npu.TextFileHolder.Text.ToLower.Split(New String() {FindMe.Text.ToLower}, StringSplitOptions.None).Length - 1 & " results").Replace("Found 1 results", "Found 1 result")
 
 
         End Try
@@ -97,7 +97,7 @@ Public Class FindReplace
         ' CInt(True) is -1 in Visual Basic, so Math.Abs turns each box into 0 or 1. The weights
         ' are the RichTextBoxFinds values, WholeWord 2 and MatchCase 4, so both boxes checked
         ' gives 6.
-        Return 0 + 4 * Math.Abs(CInt(MatchCaseCheckBox.Checked)) + 2 * Math.Abs(CInt(WholeWordCheckBox.Checked))
+        Return 4 * Math.Abs(CInt(MatchCaseCheckBox.Checked)) + 2 * Math.Abs(CInt(WholeWordCheckBox.Checked))
     End Function
 
     Private Sub ReplaceOnceButton_Click(sender As Object, e As EventArgs) Handles ReplaceOnceButton.Click
@@ -126,15 +126,15 @@ Public Class FindReplace
     Public Function CountFindMeAppearances()
         Select Case GetFindSettings()
             Case 0
-                Return (npu.TextFileHolder.Text.ToString.ToLower.Split(New String() {FindMe.Text.ToLower}, StringSplitOptions.None).Length - 1)
+                Return (npu.TextFileHolder.Text.ToLower.Split(New String() {FindMe.Text.ToLower}, StringSplitOptions.None).Length - 1)
             Case 2
                 Return FindCommon.CountWholeWordFindMeAppearances(FindMe.Text, FindOptions, False)
             Case 4
-                Return npu.TextFileHolder.Text.ToString.Split(New String() {FindMe.Text}, StringSplitOptions.None).Length - 1
+                Return npu.TextFileHolder.Text.Split(New String() {FindMe.Text}, StringSplitOptions.None).Length - 1
             Case 6
                 Return FindCommon.CountWholeWordFindMeAppearances(FindMe.Text, FindOptions, True)
             Case Else
-                Return npu.TextFileHolder.Text.ToString.ToLower.Split(New String() {FindMe.Text.ToLower}, StringSplitOptions.None).Length - 1
+                Return npu.TextFileHolder.Text.ToLower.Split(New String() {FindMe.Text.ToLower}, StringSplitOptions.None).Length - 1
         End Select
 
     End Function

@@ -1046,9 +1046,8 @@ Public Class NPUWindow
                     TextFileHolder.Text = Await reader.ReadToEndAsync()
                     LoadTimeWarningTimer.Stop()
                     Text = "Notepad Ultra: " + currentFile
-                    ' The string converts to Boolean False. This re-enables File Info, Delete and
-                    ' Duplicate through the NewFile setter.
-                    NewFile = "False"
+                    ' This re-enables File Info, Delete and Duplicate through the NewFile setter.
+                    NewFile = False
                     reader.Close()
                     ' Assigning a different font first makes the next line a real change, so the
                     ' settings font is applied to the newly loaded text.
