@@ -110,25 +110,25 @@ Public Class Find
     End Sub
 
     Private Function GetFindSettings()
-        ' CInt(True) is -1 in VB, so Math.Abs turns each box into 0 or 1. The weights match
-        ' RichTextBoxFinds.MatchCase (4) and WholeWord (2), so both ticked gives 6.
-        Return 4 * Math.Abs(CInt(MatchCaseCheckbox.Checked)) + 2 * Math.Abs(CInt(WholeWordCheckbox.Checked))
+        ' CInt(True) is -1 in VB, so Math.Abs turns each box into 0 or 1, which keeps or drops its
+        ' flag.
+        Return RichTextBoxFinds.MatchCase * Math.Abs(CInt(MatchCaseCheckbox.Checked)) + RichTextBoxFinds.WholeWord * Math.Abs(CInt(WholeWordCheckbox.Checked))
     End Function
 
     Public Function CountFindMeAppearances()
         Dim lowerCaseFindMe As String() = {FindMe.Text.ToLower}
 
         Select Case GetFindSettings()
-            Case 0 'Ignore case, partial word
+            Case RichTextBoxFinds.None 'Ignore case, partial word
                 ' Splitting on the term gives one more piece than there are matches. For example,
                 ' "a b a" split on "a" gives 3 pieces, so 2 matches.
                 Return (npu.TextFileHolder.Text.ToLower.Split(lowerCaseFindMe, StringSplitOptions.None).Length) - 1
-            Case 2 'Ignore case, whole word
+            Case RichTextBoxFinds.WholeWord 'Ignore case, whole word
                 Return FindCommon.CountWholeWordFindMeAppearances(FindMe.Text, FindOptions, False)
-            Case 4 'Match case, partial word
+            Case RichTextBoxFinds.MatchCase 'Match case, partial word
                 Dim exactFindMe As String() = {FindMe.Text}
                 Return (npu.TextFileHolder.Text.Split(exactFindMe, StringSplitOptions.None).Length) - 1
-            Case 6 'Match case, whole word
+            Case RichTextBoxFinds.MatchCase Or RichTextBoxFinds.WholeWord 'Match case, whole word
                 Return FindCommon.CountWholeWordFindMeAppearances(FindMe.Text, FindOptions, True)
             Case Else
                 Return (npu.TextFileHolder.Text.ToLower.Split(lowerCaseFindMe, StringSplitOptions.None).Length) - 1

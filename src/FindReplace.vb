@@ -94,10 +94,9 @@ Public Class FindReplace
     End Sub
 
     Private Function GetFindSettings()
-        ' CInt(True) is -1 in Visual Basic, so Math.Abs turns each box into 0 or 1. The weights
-        ' are the RichTextBoxFinds values, WholeWord 2 and MatchCase 4, so both boxes checked
-        ' gives 6.
-        Return 4 * Math.Abs(CInt(MatchCaseCheckBox.Checked)) + 2 * Math.Abs(CInt(WholeWordCheckBox.Checked))
+        ' CInt(True) is -1 in Visual Basic, so Math.Abs turns each box into 0 or 1, which keeps or
+        ' drops its flag.
+        Return RichTextBoxFinds.MatchCase * Math.Abs(CInt(MatchCaseCheckBox.Checked)) + RichTextBoxFinds.WholeWord * Math.Abs(CInt(WholeWordCheckBox.Checked))
     End Function
 
     Private Sub ReplaceOnceButton_Click(sender As Object, e As EventArgs) Handles ReplaceOnceButton.Click
@@ -125,13 +124,13 @@ Public Class FindReplace
 
     Public Function CountFindMeAppearances()
         Select Case GetFindSettings()
-            Case 0
+            Case RichTextBoxFinds.None
                 Return (npu.TextFileHolder.Text.ToLower.Split(New String() {FindMe.Text.ToLower}, StringSplitOptions.None).Length - 1)
-            Case 2
+            Case RichTextBoxFinds.WholeWord
                 Return FindCommon.CountWholeWordFindMeAppearances(FindMe.Text, FindOptions, False)
-            Case 4
+            Case RichTextBoxFinds.MatchCase
                 Return npu.TextFileHolder.Text.Split(New String() {FindMe.Text}, StringSplitOptions.None).Length - 1
-            Case 6
+            Case RichTextBoxFinds.MatchCase Or RichTextBoxFinds.WholeWord
                 Return FindCommon.CountWholeWordFindMeAppearances(FindMe.Text, FindOptions, True)
             Case Else
                 Return npu.TextFileHolder.Text.ToLower.Split(New String() {FindMe.Text.ToLower}, StringSplitOptions.None).Length - 1
