@@ -138,14 +138,13 @@ Public Class NPUWindow
     ''' </summary>
     Private Sub updateFilePicker()
         FilePicker.Items.Clear()
-        Dim files = My.Computer.FileSystem.GetFiles(basedir, FileIO.SearchOption.SearchTopLevelOnly, "*.anusberries")
         ' Every entry is cut down to its name with Remove(0, Len(basedir)), so basedir must end in
         ' "\" from here on. For example "C:\Docs\a.txt" minus "C:\Docs\" gives "a.txt".
         If basedir.EndsWith("\") <> True Then basedir = basedir & "\"
         Dim filesFound As Boolean = False
         For i = 0 To My.Settings.SupportedExtensions.Count - 1
             Dim currentExtension = My.Settings.SupportedExtensions(i)
-            files = My.Computer.FileSystem.GetFiles(basedir, FileIO.SearchOption.SearchTopLevelOnly, "*." + currentExtension)
+            Dim files = My.Computer.FileSystem.GetFiles(basedir, FileIO.SearchOption.SearchTopLevelOnly, "*." + currentExtension)
             For Each foundFile In files
                 FilePicker.Items.Add(foundFile.Remove(0, Len(basedir)))
                 filesFound = True
