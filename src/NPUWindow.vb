@@ -36,10 +36,10 @@ Public Class NPUWindow
     ''' </summary>
     Public Property NewFile As Boolean
         Get
-            Return newfilebg
+            Return newFileValue
         End Get
         Set(ByVal logicValue As Boolean)
-            newfilebg = logicValue
+            newFileValue = logicValue
 
             FileInfoToolStripMenuItem.Enabled = (Not logicValue)
             DuplicateToolStripMenuItem.Enabled = (Not logicValue)
@@ -61,7 +61,7 @@ Public Class NPUWindow
     ''' </summary>
     Dim notifyQueue As New Queue(Of Extensions.Notification)
     Dim basedirectory As String
-    Dim newfilebg As Boolean = False
+    Dim newFileValue As Boolean = False
     Dim ShowRightClick As Boolean
     Dim checkPrint As Integer
 
@@ -783,9 +783,9 @@ Public Class NPUWindow
     ''' sets StatBytes from the StatBarSize setting.
     ''' </summary>
     Public Sub RedrawStatusBar()
-        Dim overrideArray As String() = {"Chars", "Date", "Dir", "FontSize", "Size", "Status", "Mode"}
+        Dim settingSuffixes As String() = {"Chars", "Date", "Dir", "FontSize", "Size", "Status", "Mode"}
         For i = 0 To 6
-            GetStatBarObject(i).visible = CallByName(My.Settings, "StatBar" & overrideArray(i), CallType.Get)
+            GetStatBarObject(i).visible = CallByName(My.Settings, "StatBar" & settingSuffixes(i), CallType.Get)
         Next
     End Sub
 
