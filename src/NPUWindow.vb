@@ -866,13 +866,15 @@ Public Class NPUWindow
 
     Private Sub PrintToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles PrintToolStripMenuItem.Click
         PrintDocumentThingy.DocumentName = currentFile
-        ' Mono's preview leaves its own controller on the document, so the printer's is put back.
+        ' Mono's preview leaves its own controller on the document, so the printer's is put back
+        ' however the print dialog is answered.
         Dim printController = PrintDocumentThingy.PrintController
         ' DialogResult values are never negative, so the print dialog follows however the preview
         ' is closed.
         If PrintPreviewDialog1.ShowDialog > -1 Then
-            If PrintDialogue.ShowDialog = DialogResult.OK Then
-                PrintDocumentThingy.PrintController = printController
+            Dim answer = PrintDialogue.ShowDialog
+            PrintDocumentThingy.PrintController = printController
+            If answer = DialogResult.OK Then
                 PrintDocumentThingy.Print()
             End If
         End If

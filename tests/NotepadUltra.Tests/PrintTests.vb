@@ -28,7 +28,10 @@ Public Class PrintTests
         OpenLongFile()
         Dim pdfs = Path.Combine(Environment.GetFolderPath(Environment.SpecialFolder.UserProfile), "PDF")
         Dim before = If(Directory.Exists(pdfs), Directory.GetFiles(pdfs), {})
-        Dim shown = Answer("Close", "OK")
+        ' A Cancel first: the print after it still goes to the printer.
+        Dim shown = Answer("Close", "Cancel")
+        Window.PrintToolStripMenuItem.PerformClick()
+        shown = Answer("Close", "OK")
         Window.PrintToolStripMenuItem.PerformClick()
         Assert.That(shown.Count, [Is].EqualTo(2), "the preview and the print dialog")
         Dim pdf As String = Nothing

@@ -99,6 +99,8 @@ Public Module TestHelpers
                 seen.Add(If(message?.GetValue(dialog), String.Join(" ", AllControls(dialog).Select(Function(c) c.Text))))
                 If seen.Count = steps.Length Then timer.Stop()
                 If parts.Length > 1 Then AllControls(dialog).First(Function(c) TypeOf c Is TextBox Or TypeOf c Is ComboBox).Text = parts(1)
+                ' A preview draws its pages when it is painted, so it is painted before it closes.
+                If parts(0) = "Close" Then AllControls(dialog).ToList().ForEach(Sub(c) c.Refresh())
                 If parts(0) = "Close" Then dialog.Close() Else Buttons(dialog, parts(0)).First().PerformClick()
             End Sub
         timer.Start()
