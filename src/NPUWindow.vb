@@ -878,6 +878,11 @@ Public Class NPUWindow
                 PrintDocumentThingy.Print()
             End If
         End If
+        ' Mono's preview only hides its "Printing" status form. Left open, that form would keep the
+        ' program running after the main window has closed.
+        For Each statusForm In Application.OpenForms.Cast(Of Form).Where(Function(f) f.GetType.DeclaringType Is GetType(PrintControllerWithStatusDialog)).ToList
+            statusForm.Close()
+        Next
     End Sub
 
     ''' <summary>

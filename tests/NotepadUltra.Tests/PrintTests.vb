@@ -44,6 +44,8 @@ Public Class PrintTests
         text.Start()
         Dim printed = Regex.Matches(text.StandardOutput.ReadToEnd(), "line (\d+) ").Cast(Of Match).Select(Function(m) CInt(m.Groups(1).Value)).Distinct()
         Assert.That(printed, [Is].EquivalentTo(Enumerable.Range(1, 200)))
+        ' The program runs until its last form closes, so the previews leave none open behind them.
+        Assert.That(Application.OpenForms.Cast(Of Form), [Is].EqualTo({Window}))
     End Sub
 
     <Test>
