@@ -3,7 +3,7 @@ Module FindCommon
     Public Function CountWholeWordFindMeAppearances(FindMeText, FindOptions, CaseSensitive)
         If Not npu.TextFileHolder.Find(CType(FindMeText, String), 0, npu.TextFileHolder.TextLength, CType(FindOptions, RichTextBoxFinds)) = -1 Then
             Dim FindMeCount As Integer = 0
-            Dim Delimiters() = {" ", ",", "?", "!", ".", "…", ControlChars.Lf}
+            Dim Delimiters() = {" ", ",", "?", "!", ".", "…", ControlChars.Lf, ControlChars.Cr}
             ' The added space lets a term at the very end be followed by a delimiter.
             Dim FindMeInText As String = npu.TextFileHolder.Text & " "
             Dim FindMeToFindIn As String = CType(FindMeText, String)

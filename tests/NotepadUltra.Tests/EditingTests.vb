@@ -53,6 +53,9 @@ Public Class EditingTests
         find.FindMe.Text = "bobcat"
         find.NextButton.PerformClick()
         Assert.That(find.FindStatus.Text, [Is].EqualTo("Found 1 result"))
+        ' A Windows line end too: the text box keeps its carriage return.
+        Window.TextFileHolder.Text = Sample.Replace(vbLf, vbCrLf)
+        Assert.That(find.CountFindMeAppearances(), [Is].EqualTo(1))
     End Sub
 
     <Test>
